@@ -1,0 +1,149 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.Data.Objects.DataClasses
+Imports System.Runtime.Serialization
+
+
+<EdmEntityTypeAttribute(NamespaceName:="MDT2010U1Model", Name:="RolePackage"),  _
+ Serializable(),  _
+ DataContractAttribute(IsReference:=true)>  _
+Partial Public Class RolePackage
+    Inherits EntityObject
+    
+    '''<summary>
+    '''Create a new RolePackage object.
+    '''</summary>
+    '''<param name="type">Initial value of the Type property.</param>
+    '''<param name="iD">Initial value of the ID property.</param>
+    '''<param name="sequence">Initial value of the Sequence property.</param>
+    Public Shared Function CreateRolePackage(ByVal type As String, ByVal iD As Integer, ByVal sequence As Integer) As RolePackage
+        Dim rolePackage As RolePackage = New RolePackage()
+        rolePackage.Type = type
+        rolePackage.ID = iD
+        rolePackage.Sequence = sequence
+        Return rolePackage
+    End Function
+    
+    '''<summary>
+    '''There are no comments for Role in the schema.
+    '''</summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+     DataMemberAttribute()>  _
+    Public Property Role() As String
+        Get
+            Return Me._Role
+        End Get
+        Set
+            Me.OnRoleChanging(value)
+            Me.ReportPropertyChanging("Role")
+            Me._Role = StructuralObject.SetValidValue(value, true)
+            Me.ReportPropertyChanged("Role")
+            Me.OnRoleChanged
+        End Set
+    End Property
+    Private _Role As String
+    Partial Private Sub OnRoleChanging(ByVal value As String)
+    End Sub
+    Partial Private Sub OnRoleChanged
+    End Sub
+    
+    '''<summary>
+    '''There are no comments for Type in the schema.
+    '''</summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+     DataMemberAttribute()>  _
+    Public Property Type() As String
+        Get
+            Return Me._Type
+        End Get
+        Set
+            If (Me._Type <> value) Then
+                Me.OnTypeChanging(value)
+                Me.ReportPropertyChanging("Type")
+                Me._Type = StructuralObject.SetValidValue(value, false)
+                Me.ReportPropertyChanged("Type")
+                Me.OnTypeChanged
+            End If
+        End Set
+    End Property
+    Private _Type As String
+    Partial Private Sub OnTypeChanging(ByVal value As String)
+    End Sub
+    Partial Private Sub OnTypeChanged
+    End Sub
+    
+    '''<summary>
+    '''There are no comments for ID in the schema.
+    '''</summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+     DataMemberAttribute()>  _
+    Public Property ID() As Integer
+        Get
+            Return Me._ID
+        End Get
+        Set
+            If (Me._ID <> value) Then
+                Me.OnIDChanging(value)
+                Me.ReportPropertyChanging("ID")
+                Me._ID = StructuralObject.SetValidValue(value)
+                Me.ReportPropertyChanged("ID")
+                Me.OnIDChanged
+            End If
+        End Set
+    End Property
+    Private _ID As Integer
+    Partial Private Sub OnIDChanging(ByVal value As Integer)
+    End Sub
+    Partial Private Sub OnIDChanged
+    End Sub
+    
+    '''<summary>
+    '''There are no comments for Sequence in the schema.
+    '''</summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=true, IsNullable:=false),  _
+     DataMemberAttribute()>  _
+    Public Property Sequence() As Integer
+        Get
+            Return Me._Sequence
+        End Get
+        Set
+            If (Me._Sequence <> value) Then
+                Me.OnSequenceChanging(value)
+                Me.ReportPropertyChanging("Sequence")
+                Me._Sequence = StructuralObject.SetValidValue(value)
+                Me.ReportPropertyChanged("Sequence")
+                Me.OnSequenceChanged
+            End If
+        End Set
+    End Property
+    Private _Sequence As Integer
+    Partial Private Sub OnSequenceChanging(ByVal value As Integer)
+    End Sub
+    Partial Private Sub OnSequenceChanged
+    End Sub
+    
+    '''<summary>
+    '''There are no comments for Packages in the schema.
+    '''</summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=false, IsNullable:=true),  _
+     DataMemberAttribute()>  _
+    Public Property Packages() As String
+        Get
+            Return Me._Packages
+        End Get
+        Set
+            Me.OnPackagesChanging(value)
+            Me.ReportPropertyChanging("Packages")
+            Me._Packages = StructuralObject.SetValidValue(value, true)
+            Me.ReportPropertyChanged("Packages")
+            Me.OnPackagesChanged
+        End Set
+    End Property
+    Private _Packages As String
+    Partial Private Sub OnPackagesChanging(ByVal value As String)
+    End Sub
+    Partial Private Sub OnPackagesChanged
+    End Sub
+End Class
