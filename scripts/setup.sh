@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# Installs the Debian packages the build and the web host need (when missing), then restores and builds the solution.
+set -euo pipefail
+cd "$(dirname "$0")/.."
+pkgs="mono-complete mono-fastcgi-server4 nginx-light sqlite3"
+missing=""
+for p in $pkgs; do dpkg -s "$p" >/dev/null 2>&1 || missing="$missing $p"; done
+if [ -n "$missing" ]; then
+  apt-get update
+  DEBIAN_FRONTEND=noninteractive apt-get install -y $missing
+fi
+dotnet build Backend.slnx
