@@ -663,7 +663,7 @@ namespace MDTWSTool
 				}
 				if (arguments["GetComputers"] != null)
 				{
-					Output(mdtws.GetComputers(), "GetComputers");
+					foreach (MDTWebServiceMDT.ComputerIdentity c in mdtws.GetComputers()) CompIdentOutput(c, "GetComputers");
 				}
 				if (arguments["GetCustomSetting"] != null)
 				{

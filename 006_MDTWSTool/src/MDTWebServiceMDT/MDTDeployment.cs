@@ -208,27 +208,27 @@ namespace MDTWSTool.MDTWebServiceMDT {
             }
         }
 
-        public event AddComputerCompletedEventHandler AddComputerCompleted;
+        public event AddComputerCompletedEventHandler AddComputerCompleted { add { be += value; } remove { be -= value; } }
         
-        public event DeleteComputerCompletedEventHandler DeleteComputerCompleted;
+        public event DeleteComputerCompletedEventHandler DeleteComputerCompleted { add { bf += value; } remove { bf -= value; } }
         
-        public event DeleteComputerByIDCompletedEventHandler DeleteComputerByIDCompleted;
+        public event DeleteComputerByIDCompletedEventHandler DeleteComputerByIDCompleted { add { bg += value; } remove { bg -= value; } }
         
-        public event GetComputerCompletedEventHandler GetComputerCompleted;
+        public event GetComputerCompletedEventHandler GetComputerCompleted { add { bh += value; } remove { bh -= value; } }
 
-        public event GetComputersCompletedEventHandler GetComputersCompleted;
+        public event GetComputersCompletedEventHandler GetComputersCompleted { add { bi += value; } remove { bi -= value; } }
         
-        public event GetComputerIDCompletedEventHandler GetComputerIDCompleted;
+        public event GetComputerIDCompletedEventHandler GetComputerIDCompleted { add { bj += value; } remove { bj -= value; } }
         
-        public event SearchComputerIDCompletedEventHandler SearchComputerIDCompleted;
+        public event SearchComputerIDCompletedEventHandler SearchComputerIDCompleted { add { bk += value; } remove { bk -= value; } }
         
-        public event UpdateComputerCompletedEventHandler UpdateComputerCompleted;
+        public event UpdateComputerCompletedEventHandler UpdateComputerCompleted { add { bl += value; } remove { bl -= value; } }
         
-        public event UpdateComputerByIDCompletedEventHandler UpdateComputerByIDCompleted;
+        public event UpdateComputerByIDCompletedEventHandler UpdateComputerByIDCompleted { add { bm += value; } remove { bm -= value; } }
         
-        public event GetComputerRolesCompletedEventHandler GetComputerRolesCompleted;
+        public event GetComputerRolesCompletedEventHandler GetComputerRolesCompleted { add { bn += value; } remove { bn -= value; } }
         
-        public event AddLocationCompletedEventHandler AddLocationCompleted;
+        public event AddLocationCompletedEventHandler AddLocationCompleted { add { bo += value; } remove { bo -= value; } }
         
         public event DeleteLocationCompletedEventHandler DeleteLocationCompleted;
         
