@@ -3,6 +3,12 @@
 set -euo pipefail
 source "$(dirname "$0")/lib.sh"
 APP="${1:?usage: start.sh APP}"
+stop_app "$APP"   # what an earlier start left running
+mkdir -p "$RUN/$APP"
 case "$APP" in
+  mvcdemo)
+    start_process mvcdemo monitoring mono "$ROOT/stubs/MonitoringServer/bin/MonitoringServer.exe" 8091
+    wait_port 8091
+    start_site mvcdemo "$ROOT/005_MDTMonitoringServiceMVCDemo/src" 8081 9081 ;;
   *) echo "unknown app: $APP" >&2; exit 2 ;;
 esac

@@ -3,3 +3,4 @@
 set -euo pipefail
 source "$(dirname "$0")/lib.sh"
 APP="${1:?usage: stop.sh APP}"
+stop_app "$APP"

@@ -1,17 +1,49 @@
 Imports System.IO
-Imports System.Web
-Imports System.Web.Mvc
-Imports MDT_MonitoringService_MVCDemo
+Imports System.Net
+Imports System.Xml.Linq
 
+Public Class MvcDemoApp
+    Inherits StartedApp
+
+    Public Sub New()
+        MyBase.New("mvcdemo")
+    End Sub
+End Class
+
+''' <summary>MDTMonitoringServiceMVCDemo over HTTP, started with its monitoring stand-in by scripts/start.sh mvcdemo.</summary>
 Public Class MDTMonitorEventTests
+    Implements IClassFixture(Of MvcDemoApp)
 
+    Private Const Url As String = "http://127.0.0.1:8081/"
+    Private ReadOnly app As MvcDemoApp
+
+    Public Sub New(ByVal app As MvcDemoApp)
+        Me.app = app
+    End Sub
+
+    ' M1: the site root is PostEvent; an event with a computer name is forwarded and logged, and the monitoring server's id comes back.
     <Fact>
-    Public Sub PostEventWithoutComputerNameEchoesTheGivenId()
-        Dim controller As New MDTMonitorEventController()
-        Dim result = controller.PostEvent("abc-1", Nothing, "41000", Nothing, "Install", 1, 5, Nothing, "hi", Nothing, Nothing, Nothing, Nothing, Nothing)
+    Public Sub PostEventForwardsLogsAndReturnsTheId()
+        Dim reply = StartedApp.Get(Url & "?computerName=PC1&uniqueID=&stepName=Install&currentStep=1&totalSteps=5&message=hi&messageId=41000")
+        Assert.Equal(HttpStatusCode.OK, reply.Item1)
+        Dim id = XDocument.Parse(reply.Item2).Root.Value
+        Assert.NotEmpty(id)
+        Assert.Contains("for " & id & ":", File.ReadAllText(Path.Combine(app.Root, "run", "mvcdemo", "monitoring.log")))
+        Dim log = Path.Combine(app.Root, "run", "mvcdemo", "site", "logs", "MDTMonitoringService.log")
+        Assert.Contains("PC1 - Install (1/5) - hi (41000) - " & id, File.ReadAllText(log))
 
-        Dim xml = Assert.IsType(Of XmlResult)(result)
-        Assert.Equal("abc-1", xml.ObjectToSerialize)
+        ' Without a computer name nothing is forwarded or logged: the given id is echoed.
+        reply = StartedApp.Get(Url & "MDTMonitorEvent/PostEvent?uniqueID=abc-1&stepName=Install")
+        Assert.Equal("abc-1", XDocument.Parse(reply.Item2).Root.Value)
+        Assert.DoesNotContain("abc-1", File.ReadAllText(log))
+    End Sub
+
+    ' M2: Index answers with empty content.
+    <Fact>
+    Public Sub IndexIsEmpty()
+        Dim reply = StartedApp.Get(Url & "MDTMonitorEvent/Index")
+        Assert.Equal(HttpStatusCode.OK, reply.Item1)
+        Assert.Equal("", reply.Item2)
     End Sub
 
 End Class
