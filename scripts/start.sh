@@ -10,5 +10,7 @@ case "$APP" in
     start_process mvcdemo monitoring mono "$ROOT/stubs/MonitoringServer/bin/MonitoringServer.exe" 8091
     wait_port 8091
     start_site mvcdemo "$ROOT/005_MDTMonitoringServiceMVCDemo/src" 8081 9081 ;;
+  wsstubs)
+    start_site wsstubs "$ROOT/stubs/WebServices" 8085 9085 ;;
   *) echo "unknown app: $APP" >&2; exit 2 ;;
 esac
