@@ -6,6 +6,8 @@ RUN="$ROOT/run"
 # Mono compiles VB Global.asax and VB views with `vbnc` from PATH: stubs/vbnc/vbnc runs Roslyn's vbc.exe.
 export PATH="$ROOT/stubs/vbnc:$PATH"
 export MONO_IOMAP=all
+# EF4: the repaired System.Data.Entity that scripts/setup.sh puts into the private GAC run/gac.
+export MONO_GAC_PREFIX="$RUN/gac"
 
 # start_process NAME LABEL COMMAND...: runs COMMAND in the background, output in run/NAME/LABEL.log, pid in run/NAME/LABEL.pid
 # (stop_app NAME ends it).
@@ -84,5 +86,25 @@ stop_app() {
   return 0
 }
 
-# start_sqlserver PORT DATADIR SCHEMA_SCRIPT...: the SQL Server stand-in (stubs/SqlServer).
-# (written by the SQL Server stand-in issue)
+# start_sqlserver PORT DATADIR SCHEMA_SCRIPT...: the SQL Server stand-in (stubs/SqlServer) on 127.0.0.1:PORT, database NAME in
+# DATADIR/NAME.db (each script names its database with `USE NAME`), log in DATADIR/sqlserver.log, pid in DATADIR/sqlserver.pid.
+start_sqlserver() {
+  local port="$1" data="$2" pid i; shift 2
+  mkdir -p "$data"
+  nohup mono "$ROOT/stubs/SqlServer/bin/SqlServer.exe" "$port" "$data" "$@" >"$data/sqlserver.log" 2>&1 </dev/null &
+  pid=$!; echo $pid >"$data/sqlserver.pid"
+  for ((i = 0; i < 300; i++)); do
+    (exec 3<>"/dev/tcp/127.0.0.1/$port") 2>/dev/null && return 0
+    kill -0 $pid 2>/dev/null || break
+    sleep 0.2
+  done
+  echo "the SQL Server stand-in does not answer on 127.0.0.1:$port:" >&2; cat "$data/sqlserver.log" >&2; return 1
+}
+
+# stop_pidfile FILE: ends the process whose pid FILE holds, and removes FILE.
+stop_pidfile() {
+  local pid i
+  pid=$(cat "$1" 2>/dev/null || true); rm -f "$1"
+  [ -n "$pid" ] && kill "$pid" 2>/dev/null && for i in $(seq 50); do kill -0 "$pid" 2>/dev/null || return 0; sleep 0.1; done
+  [ -n "$pid" ] && kill -9 "$pid" 2>/dev/null; return 0
+}

@@ -10,3 +10,6 @@ if [ -n "$missing" ]; then
   DEBIAN_FRONTEND=noninteractive apt-get install -y $missing
 fi
 dotnet build Backend.slnx
+# EF4 on Mono: Mono's System.Data.Entity with the resources it lacks, in the private GAC run/gac (MONO_GAC_PREFIX in lib.sh).
+[ run/gac/lib/mono/gac/System.Data.Entity/4.0.0.0__b77a5c561934e089/System.Data.Entity.dll -nt \
+  stubs/EntityFrameworkResources/bin/EntityFrameworkResources.exe ] || mono stubs/EntityFrameworkResources/bin/EntityFrameworkResources.exe run/gac

@@ -10,6 +10,11 @@ case "$APP" in
     start_process mvcdemo monitoring mono "$ROOT/stubs/MonitoringServer/bin/MonitoringServer.exe" 8091
     wait_port 8091
     start_site mvcdemo "$ROOT/005_MDTMonitoringServiceMVCDemo/src" 8081 9081 ;;
+  prestaged)
+    rm -rf "$RUN/prestaged/sql"
+    start_sqlserver 14334 "$RUN/prestaged/sql" "$ROOT/004_TeltaRo/src/Schema/MDT.sql" \
+      "$ROOT/002_PreStagedComputers/src/PreStaging.sql" "$ROOT/stubs/SccmSite/SCCM.sql"
+    start_site prestaged "$ROOT/002_PreStagedComputers/src" 8084 9084 ;;
   wsstubs)
     start_site wsstubs "$ROOT/stubs/WebServices" 8085 9085 ;;
   *) echo "unknown app: $APP" >&2; exit 2 ;;

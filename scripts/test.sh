@@ -4,6 +4,7 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 bash scripts/setup.sh
+source scripts/lib.sh
 out=$(mktemp)
 set +e
 dotnet test Backend.slnx --no-build 2>&1 | tee "$out"

@@ -403,6 +403,49 @@ End Class
 <Serializable()>
 Public Class PackageMapping
     Inherits ComplexObject
+    '''<summary>
+    ''' Create a new PackageMapping object.
+    '''</summary>
+    '''<param name="aRPName">Initial value of ARPName.</param>
+    '''<param name="packages">Initial value of Packages.</param>
+    Public Shared Function CreatePackageMapping(aRPName As String, packages As String) As PackageMapping
+        Dim newPackageMapping As New PackageMapping()
+        newPackageMapping.ARPName = aRPName
+        newPackageMapping.Packages = packages
+        Return newPackageMapping
+    End Function
+    '''<summary>
+    ''' There are no comments for Property ARPName in the schema.
+    '''</summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property ARPName As String
+        Get
+            Return Me._ARPName
+        End Get
+        Set
+            Me.ReportPropertyChanging("ARPName")
+            Me._ARPName = StructuralObject.SetValidValue(value, False)
+            Me.ReportPropertyChanged("ARPName")
+        End Set
+    End Property
+    Private _ARPName As String
 
+    '''<summary>
+    ''' There are no comments for Property Packages in the schema.
+    '''</summary>
+    <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>
+    <DataMemberAttribute()>
+    Public Property Packages As String
+        Get
+            Return Me._Packages
+        End Get
+        Set
+            Me.ReportPropertyChanging("Packages")
+            Me._Packages = StructuralObject.SetValidValue(value, False)
+            Me.ReportPropertyChanged("Packages")
+        End Set
+    End Property
+    Private _Packages As String
 
 End Class

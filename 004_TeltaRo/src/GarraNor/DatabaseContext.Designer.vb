@@ -10,6 +10,8 @@ Imports System.Data.Objects.DataClasses
 Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
+<Assembly: EdmRelationshipAttribute("MDT2010_ProdModel", "FK_LocationIdentity", "LocationIdentity", System.Data.Metadata.Edm.RelationshipMultiplicity.One, GetType(Global.GarraNor.LocationIdentity), "LocationIdentity_DefaultGateway", System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Global.GarraNor.LocationIdentity_DefaultGateway), True)>
+
 
 Namespace Global.GarraNor
     Public Partial Class MDT2010_ProdEntities

@@ -1,6 +1,9 @@
 Option Strict Off
 Option Explicit On
 
+<Assembly: Global.System.Data.Objects.DataClasses.EdmSchemaAttribute()>
+<Assembly: Global.System.Data.Objects.DataClasses.EdmRelationshipAttribute("MDT2010U1Model", "FK_LocationIdentity", "LocationIdentity", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.One, GetType(LocationIdentity), "LocationIdentity_DefaultGateway", Global.System.Data.Metadata.Edm.RelationshipMultiplicity.Many, GetType(LocationIdentity_DefaultGateway), True)>
+
 Namespace My
 
     Partial Friend Class MyApplication
