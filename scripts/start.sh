@@ -10,6 +10,12 @@ case "$APP" in
     start_process mvcdemo monitoring mono "$ROOT/stubs/MonitoringServer/bin/MonitoringServer.exe" 8091
     wait_port 8091
     start_site mvcdemo "$ROOT/005_MDTMonitoringServiceMVCDemo/src" 8081 9081 ;;
+  garranor)
+    rm -rf "$RUN/garranor/sql"
+    start_sqlserver 14333 "$RUN/garranor/sql" "$ROOT/004_TeltaRo/src/Schema/MDT2010_Prod.sql"
+    start_site garranor "$ROOT/008_GarraNor/src" 8083 9083
+    # The accounts: Mono's SqliteMembershipProvider (web.config) needs its Users table made.
+    sqlite3 "$RUN/garranor/site/App_Data/Membership.db" <"$ROOT/008_GarraNor/src/App_Data/Membership.sql" ;;
   prestaged)
     rm -rf "$RUN/prestaged/sql"
     start_sqlserver 14334 "$RUN/prestaged/sql" "$ROOT/004_TeltaRo/src/Schema/MDT.sql" \

@@ -1,0 +1,1 @@
+<%@ WebService Language="VB" CodeBehind="Maintenance.asmx.vb" Class="GarraNor.Maintenance" %>
