@@ -16,6 +16,10 @@ case "$APP" in
     start_site garranor "$ROOT/008_GarraNor/src" 8083 9083
     # The accounts: Mono's SqliteMembershipProvider (web.config) needs its Users table made.
     sqlite3 "$RUN/garranor/site/App_Data/Membership.db" <"$ROOT/008_GarraNor/src/App_Data/Membership.sql" ;;
+  peldator)
+    rm -rf "$RUN/peldator/sql"
+    start_sqlserver 14332 "$RUN/peldator/sql" "$ROOT/004_TeltaRo/src/Schema/MDT.sql" "$ROOT/stubs/SccmSite/SCCM.sql"
+    start_site peldator "$ROOT/007_PeldaTor/src" 8082 9082 ;;
   prestaged)
     rm -rf "$RUN/prestaged/sql"
     start_sqlserver 14334 "$RUN/prestaged/sql" "$ROOT/004_TeltaRo/src/Schema/MDT.sql" \

@@ -1,3 +1,6 @@
+[assembly: global::System.Data.Objects.DataClasses.EdmSchemaAttribute()]
+[assembly: global::System.Data.Objects.DataClasses.EdmRelationshipAttribute("MDT2010U1Model", "FK_LocationIdentity", "LocationIdentity", global::System.Data.Metadata.Edm.RelationshipMultiplicity.One, typeof(PeldaTor.LocationIdentity), "LocationIdentity_DefaultGateway", global::System.Data.Metadata.Edm.RelationshipMultiplicity.Many, typeof(PeldaTor.LocationIdentity_DefaultGateway), true)]
+
 namespace PeldaTor
 {
 using System;

@@ -1,0 +1,1 @@
+<%@ WebService Language="C#" CodeBehind="MDT.cs" Class="PeldaTor.MDT" %>

@@ -1,0 +1,76 @@
+namespace PeldaTor
+{
+    #region Entities
+    /// <summary>
+    /// No Metadata Documentation available.
+    /// </summary>
+    [global::System.Runtime.Serialization.DataContractAttribute(IsReference=true)]
+    [global::System.Serializable()]
+    [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="MDT2010U1Model", Name="RoleIdentity")]
+    public class RoleIdentity : global::System.Data.Objects.DataClasses.EntityObject
+    {
+        #region Factory Method
+    
+        /// <summary>
+        /// Create a new RoleIdentity object.
+        /// </summary>
+        /// <param name="iD">Initial value of the ID property.</param>
+        public static RoleIdentity CreateRoleIdentity(global::System.Int32 iD)
+        {
+            RoleIdentity roleIdentity = new RoleIdentity();
+            roleIdentity.ID = iD;
+            return roleIdentity;
+        }
+
+        #endregion
+        #region Primitive Properties
+        private global::System.Int32 _ID;
+        /// <summary>
+        /// No Metadata Documentation available.
+        /// </summary>
+        [global::System.Runtime.Serialization.DataMemberAttribute()]
+        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=true, IsNullable=false)]
+        public global::System.Int32 ID
+        {
+            get
+            {
+                return _ID;
+            }
+            set
+            {
+                if (_ID != value)
+                {
+                    this.ReportPropertyChanging("ID");
+                    _ID = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value);
+                    this.ReportPropertyChanged("ID");
+                }
+            }
+        }
+
+        private global::System.String _Role;
+        /// <summary>
+        /// No Metadata Documentation available.
+        /// </summary>
+        [global::System.Runtime.Serialization.DataMemberAttribute()]
+        [global::System.Data.Objects.DataClasses.EdmScalarPropertyAttribute(EntityKeyProperty=false, IsNullable=true)]
+        public global::System.String Role
+        {
+            get
+            {
+                return _Role;
+            }
+            set
+            {
+                this.ReportPropertyChanging("Role");
+                _Role = global::System.Data.Objects.DataClasses.StructuralObject.SetValidValue(value, true);
+                this.ReportPropertyChanged("Role");
+            }
+        }
+
+        #endregion
+    
+    }
+
+    #endregion
+    
+}
