@@ -1,4 +1,4 @@
-// Stands in for Microsoft SQL Server, which cannot be had here: a TDS 7.4 server on 127.0.0.1 for System.Data.SqlClient (and
+// Stands in for SQL Server, which cannot be had here: a TDS 7.4 server on 127.0.0.1 for System.Data.SqlClient (and
 // EF4's SqlClient provider) that serves each database from its own SQLite file (see TSql.cs).
 // Usage: mono SqlServer.exe PORT DATADIR [SCRIPT.sql ...]
 // Each script names its database with a `USE NAME` batch; its batches (GO-separated: CREATE TABLE / VIEW / PROCEDURE, INSERT ...)

@@ -70,7 +70,7 @@ namespace WebServices
             ps1.Collections.Add(new Collection { CollectionID = "PS100012", Name = "Deploy Windows 7 - Pilot" });
             ps1.Packages.Add(new Package { PackageID = "PS100001", Name = "Boot image (x86)" });
             ps1.Packages.Add(new Package { PackageID = "PS100002", Name = "Windows 7 Enterprise" });
-            ps1.Packages.Add(new Package { PackageID = "PS100003", Name = "MDT Toolkit Package" });
+            ps1.Packages.Add(new Package { PackageID = "PS100003", Name = "Toolkit Package" });
             ps1.Packages.Add(new Package { PackageID = "PS100004", Name = "Office 2010", State = "Install Pending" });
             ps1.Packages.Add(new Package { PackageID = "PS100005", Name = "Deploy Windows 7", Description = "Windows 7 with MDT", BootImageID = "PS100001", IsTaskSequence = true, References = { "PS100001", "PS100002", "PS100003", "PS100004" } });
             ps1.Packages.Add(new Package { PackageID = "PS100006", Name = "Install Office", Description = "Office only", IsTaskSequence = true, References = { "PS100004" } });
