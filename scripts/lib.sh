@@ -100,11 +100,3 @@ start_sqlserver() {
   done
   echo "the SQL Server stand-in does not answer on 127.0.0.1:$port:" >&2; cat "$data/sqlserver.log" >&2; return 1
 }
-
-# stop_pidfile FILE: ends the process whose pid FILE holds, and removes FILE.
-stop_pidfile() {
-  local pid i
-  pid=$(cat "$1" 2>/dev/null || true); rm -f "$1"
-  [ -n "$pid" ] && kill "$pid" 2>/dev/null && for i in $(seq 50); do kill -0 "$pid" 2>/dev/null || return 0; sleep 0.1; done
-  [ -n "$pid" ] && kill -9 "$pid" 2>/dev/null; return 0
-}

@@ -1,5 +1,6 @@
 #!/usr/bin/env bash
-# Starts one web app with the stand-ins it needs: bash scripts/start.sh APP (mvcdemo, peldator, garranor, prestaged, wsstubs).
+# Starts one web app with the stand-ins it needs: bash scripts/start.sh APP (mvcdemo, peldator, garranor, prestaged, wsstubs;
+# teltaro: no site, only the SQL Server stand-in with the databases of TeltaRo's models, for its example and tests).
 set -euo pipefail
 source "$(dirname "$0")/lib.sh"
 APP="${1:?usage: start.sh APP}"
@@ -27,5 +28,9 @@ case "$APP" in
     start_site prestaged "$ROOT/002_PreStagedComputers/src" 8084 9084 ;;
   wsstubs)
     start_site wsstubs "$ROOT/stubs/WebServices" 8085 9085 ;;
+  teltaro)
+    rm -rf "$RUN/teltaro/sql"
+    start_sqlserver 14335 "$RUN/teltaro/sql" "$ROOT/004_TeltaRo/src/Schema/MDT.sql" "$ROOT/004_TeltaRo/src/Schema/MDT2010_Prod.sql" \
+      "$ROOT/stubs/SccmSite/SCCM.sql" ;;
   *) echo "unknown app: $APP" >&2; exit 2 ;;
 esac

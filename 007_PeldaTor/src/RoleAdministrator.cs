@@ -9,24 +9,6 @@ namespace PeldaTor
     [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="MDT2010U1Model", Name="RoleAdministrator")]
     public class RoleAdministrator : global::System.Data.Objects.DataClasses.EntityObject
     {
-        #region Factory Method
-    
-        /// <summary>
-        /// Create a new RoleAdministrator object.
-        /// </summary>
-        /// <param name="type">Initial value of the Type property.</param>
-        /// <param name="iD">Initial value of the ID property.</param>
-        /// <param name="sequence">Initial value of the Sequence property.</param>
-        public static RoleAdministrator CreateRoleAdministrator(global::System.String type, global::System.Int32 iD, global::System.Int32 sequence)
-        {
-            RoleAdministrator roleAdministrator = new RoleAdministrator();
-            roleAdministrator.Type = type;
-            roleAdministrator.ID = iD;
-            roleAdministrator.Sequence = sequence;
-            return roleAdministrator;
-        }
-
-        #endregion
         #region Primitive Properties
         private global::System.String _Role;
         /// <summary>

@@ -9,24 +9,6 @@ namespace PeldaTor
     [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="MDT2010U1Model", Name="RoleApplication")]
     public class RoleApplication : global::System.Data.Objects.DataClasses.EntityObject
     {
-        #region Factory Method
-    
-        /// <summary>
-        /// Create a new RoleApplication object.
-        /// </summary>
-        /// <param name="type">Initial value of the Type property.</param>
-        /// <param name="iD">Initial value of the ID property.</param>
-        /// <param name="sequence">Initial value of the Sequence property.</param>
-        public static RoleApplication CreateRoleApplication(global::System.String type, global::System.Int32 iD, global::System.Int32 sequence)
-        {
-            RoleApplication roleApplication = new RoleApplication();
-            roleApplication.Type = type;
-            roleApplication.ID = iD;
-            roleApplication.Sequence = sequence;
-            return roleApplication;
-        }
-
-        #endregion
         #region Primitive Properties
         private global::System.String _Role;
         /// <summary>

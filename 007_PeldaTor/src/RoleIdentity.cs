@@ -9,20 +9,6 @@ namespace PeldaTor
     [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="MDT2010U1Model", Name="RoleIdentity")]
     public class RoleIdentity : global::System.Data.Objects.DataClasses.EntityObject
     {
-        #region Factory Method
-    
-        /// <summary>
-        /// Create a new RoleIdentity object.
-        /// </summary>
-        /// <param name="iD">Initial value of the ID property.</param>
-        public static RoleIdentity CreateRoleIdentity(global::System.Int32 iD)
-        {
-            RoleIdentity roleIdentity = new RoleIdentity();
-            roleIdentity.ID = iD;
-            return roleIdentity;
-        }
-
-        #endregion
         #region Primitive Properties
         private global::System.Int32 _ID;
         /// <summary>

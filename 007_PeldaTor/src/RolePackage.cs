@@ -9,24 +9,6 @@ namespace PeldaTor
     [global::System.Data.Objects.DataClasses.EdmEntityTypeAttribute(NamespaceName="MDT2010U1Model", Name="RolePackage")]
     public class RolePackage : global::System.Data.Objects.DataClasses.EntityObject
     {
-        #region Factory Method
-    
-        /// <summary>
-        /// Create a new RolePackage object.
-        /// </summary>
-        /// <param name="type">Initial value of the Type property.</param>
-        /// <param name="iD">Initial value of the ID property.</param>
-        /// <param name="sequence">Initial value of the Sequence property.</param>
-        public static RolePackage CreateRolePackage(global::System.String type, global::System.Int32 iD, global::System.Int32 sequence)
-        {
-            RolePackage rolePackage = new RolePackage();
-            rolePackage.Type = type;
-            rolePackage.ID = iD;
-            rolePackage.Sequence = sequence;
-            return rolePackage;
-        }
-
-        #endregion
         #region Primitive Properties
         private global::System.String _Role;
         /// <summary>

@@ -1,11 +1,11 @@
 Imports System.Collections.Specialized
 
 ''' <summary>
-''' web.config's appSettings as one application-wide collection that can be written in memory: SwitchGlobalMode writes
-''' GlobalMaintenance, Index and Maintenance.asmx read it. Mono's System.Web.Configuration.WebConfigurationManager.AppSettings
-''' keeps a separate copy per request path, so a value written on /Home/SwitchGlobalMode was never seen on / or on
-''' /Maintenance.asmx. A type of the GarraNor namespace comes before an imported one, so HomeController and Maintenance use
-''' this class.
+''' Stands in for System.Web.Configuration.WebConfigurationManager.AppSettings, because Mono's behaves otherwise than the one
+''' GarraNor was written for: Mono keeps a separate in-memory copy of appSettings per request path, so the GlobalMaintenance that
+''' SwitchGlobalMode writes on /Home/SwitchGlobalMode was never seen on / or on /Maintenance.asmx. Here the application has one
+''' copy, read from web.config at first use. A type of the GarraNor namespace comes before an imported one, so HomeController
+''' and Maintenance use this class.
 ''' </summary>
 Public NotInheritable Class WebConfigurationManager
     Private Shared ReadOnly settings As New NameValueCollection(System.Web.Configuration.WebConfigurationManager.AppSettings)

@@ -135,23 +135,17 @@ namespace System.Data.Services
         {
             EdmModel model = new EdmModel();
             EdmEntityContainer container = new EdmEntityContainer(sets.Select(s => s.ElementType.NamespaceName).FirstOrDefault() ?? containerName, containerName);
-            Dictionary<string, EdmEntityType> types = new Dictionary<string, EdmEntityType>();
             foreach (EntitySet set in sets)
             {
-                EdmEntityType type;
-                if (!types.TryGetValue(set.ElementType.FullName, out type))
+                EdmEntityType type = new EdmEntityType(set.ElementType.NamespaceName, set.ElementType.Name);
+                foreach (System.Data.Metadata.Edm.EdmProperty property in set.ElementType.Properties)
                 {
-                    type = new EdmEntityType(set.ElementType.NamespaceName, set.ElementType.Name);
-                    foreach (System.Data.Metadata.Edm.EdmProperty property in set.ElementType.Properties)
-                    {
-                        EdmPrimitiveTypeKind kind = (EdmPrimitiveTypeKind)Enum.Parse(typeof(EdmPrimitiveTypeKind), ((PrimitiveType)property.TypeUsage.EdmType).PrimitiveTypeKind.ToString());
-                        EdmStructuralProperty edmProperty = type.AddStructuralProperty(property.Name, kind, property.Nullable);
-                        if (set.ElementType.KeyMembers.Contains(property.Name))
-                            type.AddKeys(edmProperty);
-                    }
-                    types.Add(set.ElementType.FullName, type);
-                    model.AddElement(type);
+                    EdmPrimitiveTypeKind kind = (EdmPrimitiveTypeKind)Enum.Parse(typeof(EdmPrimitiveTypeKind), ((PrimitiveType)property.TypeUsage.EdmType).PrimitiveTypeKind.ToString());
+                    EdmStructuralProperty edmProperty = type.AddStructuralProperty(property.Name, kind, property.Nullable);
+                    if (set.ElementType.KeyMembers.Contains(property.Name))
+                        type.AddKeys(edmProperty);
                 }
+                model.AddElement(type);
                 container.AddEntitySet(set.Name, type);
             }
             model.AddElement(container);

@@ -12,22 +12,11 @@ namespace System.Data.Services
         None = 0,
         ReadSingle = 1,
         ReadMultiple = 2,
-        WriteAppend = 4,
-        WriteReplace = 8,
-        WriteDelete = 16,
-        WriteMerge = 32,
-        AllRead = ReadSingle | ReadMultiple,
-        AllWrite = WriteAppend | WriteReplace | WriteDelete | WriteMerge,
-        All = AllRead | AllWrite
+        AllRead = ReadSingle | ReadMultiple
     }
 
     public sealed class DataServiceBehavior
     {
-        internal DataServiceBehavior()
-        {
-            MaxProtocolVersion = DataServiceProtocolVersion.V1;
-        }
-
         public DataServiceProtocolVersion MaxProtocolVersion { get; set; }
     }
 

@@ -5,7 +5,6 @@ using System;
 using System.Collections.Generic;
 using System.Collections.Specialized;
 using System.Net;
-using System.Security;
 using System.Text;
 
 class Program
@@ -35,7 +34,7 @@ class Program
                 events[id].Add(new NameValueCollection(request.QueryString));
                 Console.WriteLine("event {0} for {1}: {2}", events[id].Count, id, request.Url.Query);
                 response.ContentType = "text/xml";
-                body = "<ID>" + SecurityElement.Escape(id) + "</ID>";
+                body = "<ID>" + id + "</ID>";
             }
             else
             {

@@ -46,7 +46,7 @@ namespace SqlServer
                 foreach (string batch in TSql.Batches(File.ReadAllText(path)))
                 {
                     string text = batch;
-                    var use = Regex.Match(text, @"^(?:\s|--[^\n]*\n|/\*.*?\*/)*USE\s+\[?(\w+)\]?\s*;?", RegexOptions.IgnoreCase | RegexOptions.Singleline);
+                    var use = Regex.Match(text, @"^(?:\s|--[^\n]*\n)*USE\s+(\w+)", RegexOptions.IgnoreCase);
                     if (use.Success)
                     {
                         string name = use.Groups[1].Value;
@@ -97,7 +97,7 @@ namespace SqlServer
     /// <summary>One client connection: reads TDS messages, answers them with token streams.</summary>
     class Connection : ISink
     {
-        static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 }; // SQL_Latin1_General_CP1_CI_AS
+        internal static readonly byte[] Collation = { 0x09, 0x04, 0xD0, 0x00, 0x34 }; // SQL_Latin1_General_CP1_CI_AS
         static long transactions;
         readonly TcpClient client;
         Stream stream;
@@ -134,7 +134,6 @@ namespace SqlServer
                         case 0x01: SqlBatch(data); break;
                         case 0x03: Rpc(data); break;
                         case 0x0E: TransactionManager(data); break;
-                        case 0x06: Done(0xFD, 0x20, 0, 0); break;
                         default: Error(50000, "unsupported TDS message type " + type, 16); Done(0xFD, 0x02, 0, 0); break;
                     }
                     Send();
@@ -232,7 +231,7 @@ namespace SqlServer
             var a = new BinaryWriter(ack, Encoding.Unicode);
             a.Write((byte)1);
             a.Write(new byte[] { 0x74, 0x00, 0x00, 0x04 });
-            BVarchar(a, "Microsoft SQL Server");
+            BVarchar(a, "SqlServer");
             a.Write(new byte[] { 11, 0, 0x08, 0x34 });
             w.Write((byte)0xAD);
             w.Write((ushort)ack.Length);
@@ -271,7 +270,7 @@ namespace SqlServer
                 p += n * 2 + 1; // name, status flags
                 args.Add(new KeyValuePair<string, object>(pname.Length > 0 ? pname.TrimStart('@') : null, ReadValue(d, ref p)));
             }
-            if (procId == 10 || (name != null && Session.ProcName(name).Equals("sp_executesql", StringComparison.OrdinalIgnoreCase)))
+            if (procId == 10) // sp_executesql
             {
                 string text = args[0].Value as string;
                 var vars = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
@@ -316,14 +315,6 @@ namespace SqlServer
                 {
                     if (request == 7) session.Commit(); else session.Rollback();
                     EnvChangeBytes((byte)(request == 7 ? 9 : 10), new byte[0], BitConverter.GetBytes(transaction));
-                    p += 2;
-                    p += 1 + d[p] * 2; // transaction name
-                    if (p < d.Length && (d[p] & 1) != 0) // and begin a new one
-                    {
-                        session.Begin();
-                        transaction = Interlocked.Increment(ref transactions);
-                        EnvChangeBytes(8, BitConverter.GetBytes(transaction), new byte[0]);
-                    }
                 }
                 Done(0xFD, 0, 0, 0);
             }
@@ -334,7 +325,7 @@ namespace SqlServer
             }
         }
 
-        // ---- RPC parameter values ----
+        // ---- RPC parameter values: int (INTN), NVARCHAR, NTEXT (a statement past 4000 characters) ----
 
         static object ReadValue(byte[] d, ref int p)
         {
@@ -342,109 +333,26 @@ namespace SqlServer
             int len;
             switch (type)
             {
-                case 0x1F: return DBNull.Value;
-                case 0x30: return (long)d[p++];
-                case 0x32: return d[p++] != 0;
-                case 0x34: p += 2; return (long)BitConverter.ToInt16(d, p - 2);
-                case 0x38: p += 4; return (long)BitConverter.ToInt32(d, p - 4);
-                case 0x7F: p += 8; return BitConverter.ToInt64(d, p - 8);
-                case 0x3B: p += 4; return (double)BitConverter.ToSingle(d, p - 4);
-                case 0x3E: p += 8; return BitConverter.ToDouble(d, p - 8);
-                case 0x3D: case 0x3A: case 0x3C: case 0x7A:
-                    len = type == 0x3D || type == 0x3C ? 8 : 4;
-                    p += len;
-                    return Fixed(type == 0x3D || type == 0x3A ? (byte)0x6F : (byte)0x6E, d, p - len, len);
-                case 0x26: case 0x68: case 0x6D: case 0x6F: case 0x24: case 0x6E:
+                case 0x26:
                     p++;
                     len = d[p++];
                     p += len;
-                    return len == 0 ? DBNull.Value : Fixed(type, d, p - len, len);
-                case 0x6A: case 0x6C:
-                {
+                    return len == 0 ? DBNull.Value : (object)(len == 4 ? BitConverter.ToInt32(d, p - 4) : BitConverter.ToInt64(d, p - 8));
+                case 0xE7:
+                    p += 7; // max length, collation
+                    len = BitConverter.ToUInt16(d, p);
                     p += 2;
-                    byte scale = d[p++];
-                    len = d[p++];
+                    if (len == 0xFFFF) return DBNull.Value;
                     p += len;
-                    if (len == 0) return DBNull.Value;
-                    var bits = new int[3];
-                    for (int i = 0; i < 3 && 4 * i + 4 < len; i++) bits[i] = BitConverter.ToInt32(d, p - len + 1 + 4 * i);
-                    return new decimal(bits[0], bits[1], bits[2], d[p - len] == 0, scale);
-                }
-                case 0x28: case 0x29: case 0x2A: case 0x2B:
-                {
-                    byte scale = type == 0x28 ? (byte)0 : d[p++];
-                    len = d[p++];
-                    p += len;
-                    if (len == 0) return DBNull.Value;
-                    int q = p - len, timeLength = type == 0x28 ? 0 : scale <= 2 ? 3 : scale <= 4 ? 4 : 5;
-                    long time = 0;
-                    for (int i = timeLength - 1; i >= 0; i--) time = time * 256 + d[q + i];
-                    q += timeLength;
-                    if (type == 0x29) return new TimeSpan((long)(time * Math.Pow(10, 7 - scale)));
-                    int days = d[q] | d[q + 1] << 8 | d[q + 2] << 16;
-                    var value = new DateTime(1, 1, 1).AddDays(days).AddTicks((long)(time * Math.Pow(10, 7 - scale)));
-                    return type == 0x2B ? value.AddMinutes(BitConverter.ToInt16(d, q + 3)) : value;
-                }
-                case 0xE7: case 0xEF: case 0xA7: case 0xAF: case 0xA5: case 0xAD:
-                {
-                    int max = BitConverter.ToUInt16(d, p);
-                    p += 2;
-                    bool text = type != 0xA5 && type != 0xAD;
-                    if (text) p += 5;
-                    byte[] bytes;
-                    if (max == 0xFFFF) bytes = ReadPlp(d, ref p);
-                    else
-                    {
-                        len = BitConverter.ToUInt16(d, p);
-                        p += 2;
-                        bytes = len == 0xFFFF ? null : d.Skip(p).Take(len).ToArray();
-                        if (bytes != null) p += len;
-                    }
-                    if (bytes == null) return DBNull.Value;
-                    return !text ? (object)bytes : type == 0xE7 || type == 0xEF ? Encoding.Unicode.GetString(bytes) : Encoding.GetEncoding(28591).GetString(bytes);
-                }
-                case 0x63: case 0x23: case 0x22:
-                {
-                    p += type == 0x22 ? 4 : 9; // max length (and collation)
+                    return Encoding.Unicode.GetString(d, p - len, len);
+                case 0x63:
+                    p += 9; // max length, collation
                     len = BitConverter.ToInt32(d, p);
                     p += 4;
                     if (len == -1) return DBNull.Value;
                     p += len;
-                    return type == 0x22 ? (object)d.Skip(p - len).Take(len).ToArray()
-                        : type == 0x63 ? Encoding.Unicode.GetString(d, p - len, len) : Encoding.GetEncoding(28591).GetString(d, p - len, len);
-                }
+                    return Encoding.Unicode.GetString(d, p - len, len);
                 default: throw new SqlError(50000, "unsupported parameter type 0x" + type.ToString("X2"));
-            }
-        }
-
-        static byte[] ReadPlp(byte[] d, ref int p)
-        {
-            ulong total = BitConverter.ToUInt64(d, p);
-            p += 8;
-            if (total == ulong.MaxValue) return null;
-            var bytes = new MemoryStream();
-            while (true)
-            {
-                int chunk = BitConverter.ToInt32(d, p);
-                p += 4;
-                if (chunk == 0) return bytes.ToArray();
-                bytes.Write(d, p, chunk);
-                p += chunk;
-            }
-        }
-
-        static object Fixed(byte type, byte[] d, int p, int len)
-        {
-            switch (type)
-            {
-                case 0x26: return len == 1 ? d[p] : len == 2 ? BitConverter.ToInt16(d, p) : len == 4 ? BitConverter.ToInt32(d, p) : BitConverter.ToInt64(d, p);
-                case 0x68: return d[p] != 0;
-                case 0x6D: return len == 4 ? BitConverter.ToSingle(d, p) : BitConverter.ToDouble(d, p);
-                case 0x24: return new Guid(d.Skip(p).Take(16).ToArray());
-                case 0x6E: return (len == 4 ? BitConverter.ToInt32(d, p) : ((long)BitConverter.ToInt32(d, p) << 32) | BitConverter.ToUInt32(d, p + 4)) / 10000m;
-                default: // 0x6F
-                    if (len == 4) return new DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(d, p)).AddMinutes(BitConverter.ToUInt16(d, p + 2));
-                    return new DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(d, p)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(d, p + 4) * 10 / 3.0));
             }
         }
 
@@ -536,109 +444,42 @@ namespace SqlServer
         }
     }
 
-    /// <summary>The TDS type of a result column, from its declared (SQLite) type, else from its values.</summary>
+    /// <summary>The TDS type of a result column (int or nvarchar), from its declared (SQLite) type, else from its values.</summary>
     class ColumnType
     {
-        byte type;
-        int length; // bytes; -1: PLP (max)
-        byte precision, scale;
+        bool integer;
+        int length; // bytes of an nvarchar
 
         public static ColumnType Of(string declared, IEnumerable<object> values)
         {
-            var m = Regex.Match(declared.ToLowerInvariant(), @"^\s*([a-z_ ]*[a-z_])\s*(?:\(\s*(\d+)\s*(?:,\s*(\d+))?\s*\))?");
+            var m = Regex.Match(declared.ToLowerInvariant(), @"^\s*(\w+)\s*(?:\(\s*(\d+)\s*\))?");
             string name = m.Groups[1].Value;
-            int n = m.Groups[2].Success ? int.Parse(m.Groups[2].Value) : -1, s = m.Groups[3].Success ? int.Parse(m.Groups[3].Value) : 0;
-            switch (name)
-            {
-                case "int": case "integer": return new ColumnType { type = 0x26, length = 4 };
-                case "bigint": return new ColumnType { type = 0x26, length = 8 };
-                case "smallint": return new ColumnType { type = 0x26, length = 2 };
-                case "tinyint": return new ColumnType { type = 0x26, length = 1 };
-                case "bit": case "bool": case "boolean": return new ColumnType { type = 0x68, length = 1 };
-                case "float": case "double": return new ColumnType { type = 0x6D, length = 8 };
-                case "real": return new ColumnType { type = 0x6D, length = 4 };
-                case "decimal": case "numeric": return new ColumnType { type = 0x6A, length = 17, precision = (byte)(n > 0 ? n : 18), scale = (byte)s };
-                case "money": case "smallmoney": return new ColumnType { type = 0x6A, length = 17, precision = 19, scale = 4 };
-                case "datetime": case "smalldatetime": case "date": case "datetime2": return new ColumnType { type = 0x6F, length = 8 };
-                case "uniqueidentifier": case "guid": return new ColumnType { type = 0x24, length = 16 };
-                case "varbinary": case "binary": case "image": case "blob": case "timestamp": case "rowversion":
-                    return new ColumnType { type = 0xA5, length = n > 0 && n <= 8000 ? n : name == "timestamp" || name == "rowversion" ? 8 : -1 };
-            }
-            if (name.Contains("char") || name.Contains("text") || name == "sysname" || name == "xml")
-                return new ColumnType { type = 0xE7, length = n > 0 && n <= 4000 ? 2 * n : -1 };
+            if (name == "int" || name == "integer") return new ColumnType { integer = true };
+            if (name.Contains("char")) return new ColumnType { length = 2 * int.Parse(m.Groups[2].Value) };
             var present = values.Where(v => v != null && !(v is DBNull)).ToList();
-            if (present.Count > 0 && present.All(v => v is long || v is int || v is short || v is byte))
-                return new ColumnType { type = 0x26, length = present.All(v => Convert.ToInt64(v) >= int.MinValue && Convert.ToInt64(v) <= int.MaxValue) ? 4 : 8 };
-            if (present.Count > 0 && present.All(v => v is double || v is long || v is int)) return new ColumnType { type = 0x6D, length = 8 };
-            if (present.Count > 0 && present.All(v => v is bool)) return new ColumnType { type = 0x68, length = 1 };
-            if (present.Count > 0 && present.All(v => v is DateTime)) return new ColumnType { type = 0x6F, length = 8 };
-            if (present.Count > 0 && present.All(v => v is Guid)) return new ColumnType { type = 0x24, length = 16 };
-            if (present.Count > 0 && present.All(v => v is decimal)) return new ColumnType { type = 0x6A, length = 17, precision = 38, scale = 10 };
-            if (present.Count > 0 && present.All(v => v is byte[])) return new ColumnType { type = 0xA5, length = -1 };
-            return new ColumnType { type = 0xE7, length = present.Any(v => Convert.ToString(v, CultureInfo.InvariantCulture).Length > 4000) ? -1 : 8000 };
+            return new ColumnType { integer = present.Count > 0 && present.All(v => v is long || v is int), length = 8000 };
         }
 
         public void WriteInfo(BinaryWriter b)
         {
-            b.Write(type);
-            if (type == 0xE7 || type == 0xA5)
-            {
-                b.Write((ushort)(length < 0 ? 0xFFFF : length));
-                if (type == 0xE7) b.Write(new byte[] { 0x09, 0x04, 0xD0, 0x00, 0x34 });
-            }
-            else
-            {
-                b.Write((byte)length);
-                if (type == 0x6A) { b.Write(precision); b.Write(scale); }
-            }
+            if (integer) { b.Write((byte)0x26); b.Write((byte)4); return; }
+            b.Write((byte)0xE7);
+            b.Write((ushort)length);
+            b.Write(Connection.Collation);
         }
 
         public void WriteValue(BinaryWriter b, object v)
         {
             bool isNull = v == null || v is DBNull;
-            var inv = CultureInfo.InvariantCulture;
-            if (type == 0xE7 || type == 0xA5)
+            if (integer)
             {
-                byte[] bytes = isNull ? null : type == 0xA5 ? (v as byte[] ?? Encoding.UTF8.GetBytes(Convert.ToString(v, inv)))
-                    : Encoding.Unicode.GetBytes(v is DateTime dt ? dt.ToString("yyyy-MM-dd HH:mm:ss.fff", inv) : Convert.ToString(v, inv));
-                if (length >= 0) { b.Write((ushort)(bytes == null ? 0xFFFF : bytes.Length)); if (bytes != null) b.Write(bytes); return; }
-                if (bytes == null) { b.Write(ulong.MaxValue); return; }
-                b.Write((ulong)bytes.Length);
-                if (bytes.Length > 0) { b.Write(bytes.Length); b.Write(bytes); }
-                b.Write(0);
+                b.Write((byte)(isNull ? 0 : 4));
+                if (!isNull) b.Write(Convert.ToInt32(v, CultureInfo.InvariantCulture));
                 return;
             }
-            if (isNull) { b.Write((byte)0); return; }
-            b.Write((byte)length);
-            switch (type)
-            {
-                case 0x26:
-                    long l = Convert.ToInt64(v, inv);
-                    if (length == 1) b.Write((byte)l); else if (length == 2) b.Write((short)l); else if (length == 4) b.Write((int)l); else b.Write(l);
-                    break;
-                case 0x68: b.Write((byte)(v is string s ? (s == "0" || s.Equals("false", StringComparison.OrdinalIgnoreCase) ? 0 : 1) : Convert.ToDouble(v, inv) != 0 ? 1 : 0)); break;
-                case 0x6D: if (length == 4) b.Write(Convert.ToSingle(v, inv)); else b.Write(Convert.ToDouble(v, inv)); break;
-                case 0x24: b.Write((v is Guid g ? g : Guid.Parse(Convert.ToString(v, inv))).ToByteArray()); break;
-                case 0x6F:
-                {
-                    DateTime d = v is DateTime dt ? dt : DateTime.Parse(Convert.ToString(v, inv), inv);
-                    int days = (d.Date - new DateTime(1900, 1, 1)).Days;
-                    long time = (long)Math.Round(d.TimeOfDay.Ticks * 300.0 / TimeSpan.TicksPerSecond);
-                    if (time >= 300L * 86400) { days++; time = 0; }
-                    b.Write(days);
-                    b.Write((uint)time);
-                    break;
-                }
-                default: // 0x6A
-                {
-                    decimal m = decimal.Round(Convert.ToDecimal(v, inv), scale);
-                    for (int i = 0; i < scale; i++) m *= 10;
-                    int[] bits = decimal.GetBits(decimal.Truncate(m));
-                    b.Write((byte)(m < 0 ? 0 : 1));
-                    b.Write(bits[0]); b.Write(bits[1]); b.Write(bits[2]); b.Write(0);
-                    break;
-                }
-            }
+            byte[] bytes = isNull ? null : Encoding.Unicode.GetBytes(Convert.ToString(v, CultureInfo.InvariantCulture));
+            b.Write((ushort)(bytes == null ? 0xFFFF : bytes.Length));
+            if (bytes != null) b.Write(bytes);
         }
     }
 }

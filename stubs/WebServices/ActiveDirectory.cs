@@ -18,7 +18,6 @@ namespace WebServices
             public string Name;
             public string Class; // organizationalUnit, container, computer, user, group
             public Entry Parent;
-            public string DomainDN;
             public Dictionary<string, string> Attributes = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
             public List<Entry> Members = new List<Entry>();
 
@@ -38,9 +37,7 @@ namespace WebServices
         {
             public string Code;
             public string Server;
-            public string ParentCode; // empty for a primary site
-            public string[] Boundaries; // AD site names or subnets
-            public bool ServerLocatorPoint;
+            public string[] Boundaries; // AD site names
         }
 
         const string Domain = "example.local";
@@ -56,32 +53,21 @@ namespace WebServices
             Entry users = Add("Users", "container", null);
             Add("System", "container", null);
             Entry workstations = Add("Workstations", "organizationalUnit", null);
-            Entry servers = Add("Servers", "organizationalUnit", null);
-            Entry staff = Add("Staff", "organizationalUnit", null);
             Entry pc1 = Add("PC001", "computer", workstations);
             pc1.Attributes["description"] = "Reception desk";
             pc1.Attributes["netbootGUID"] = "6f1c2a3b-0000-4000-8000-001122334455";
-            pc1.Attributes["operatingSystem"] = "Windows 7 Enterprise";
-            Add("PC002", "computer", workstations).Attributes["operatingSystem"] = "Windows 7 Enterprise";
-            Add("SRV01", "computer", servers).Attributes["operatingSystem"] = "Windows Server 2008 R2";
-            Add("KIOSK01", "computer", computers);
-            Entry alice = Add("alice", "user", staff);
+            Add("PC002", "computer", computers);
+            Entry alice = Add("alice", "user", users);
             alice.Attributes["displayName"] = "Alice Andersson";
-            alice.Attributes["mail"] = "alice@example.local";
-            Entry bob = Add("bob", "user", users);
-            bob.Attributes["displayName"] = "Bob Berg";
             Add("Workstation-Admins", "group", users).Members.Add(alice);
             Add("OSD-Computers", "group", workstations).Members.Add(pc1);
-            Add("Server-Admins", "group", servers).Members.Add(bob);
-            Sites.Add(new AdSite { Name = "Default-First-Site-Name", Subnets = new[] { "127.0.0.0/8", "192.168.1.0/24" } });
-            Sites.Add(new AdSite { Name = "Branch-Office", Subnets = new[] { "10.20.0.0/16" } });
-            SmsSites.Add(new SmsSite { Code = "PS1", Server = "SCCM01.example.local", ParentCode = "", Boundaries = new[] { "Default-First-Site-Name" }, ServerLocatorPoint = true });
-            SmsSites.Add(new SmsSite { Code = "BR1", Server = "SCCM02.example.local", ParentCode = "PS1", Boundaries = new[] { "10.20.0.0/16" } });
+            Sites.Add(new AdSite { Name = "Default-First-Site-Name", Subnets = new[] { "127.0.0.0/8" } });
+            SmsSites.Add(new SmsSite { Code = "PS1", Server = "SCCM01.example.local", Boundaries = new[] { "Default-First-Site-Name" } });
         }
 
         static Entry Add(string name, string cls, Entry parent)
         {
-            Entry e = new Entry { Name = name, Class = cls, Parent = parent, DomainDN = DomainDN };
+            Entry e = new Entry { Name = name, Class = cls, Parent = parent };
             Entries.Add(e);
             return e;
         }
@@ -168,7 +154,7 @@ namespace WebServices
             return string.Equals((domainName ?? "").Trim(), Domain, StringComparison.OrdinalIgnoreCase) && FindDN(dn) != null ? dn : "";
         }
 
-        static bool InSubnet(string ip, string subnet)
+        internal static bool InSubnet(string ip, string subnet)
         {
             IPAddress a, net;
             string[] parts = subnet.Split('/');
@@ -199,22 +185,8 @@ namespace WebServices
             string adSite = SiteOf(ip);
             lock (Sync)
             {
-                return SmsSites.FirstOrDefault(s => s.Boundaries.Any(b => b.Contains("/") ? InSubnet(ip, b) : b == adSite && adSite != ""));
+                return SmsSites.FirstOrDefault(s => s.Boundaries.Contains(adSite));
             }
-        }
-
-        static string AssignedSiteOf(string ip)
-        {
-            SmsSite s = SmsSiteOf(ip);
-            lock (Sync)
-            {
-                while (s != null && s.ParentCode != "")
-                {
-                    string parent = s.ParentCode;
-                    s = SmsSites.FirstOrDefault(p => p.Code == parent);
-                }
-            }
-            return s == null ? "" : s.Code;
         }
 
         string CallerAddress
@@ -377,7 +349,7 @@ namespace WebServices
             lock (Sync)
             {
                 Entry e = Find("computer", ComputerName);
-                return e == null ? "" : (e.Parent == null ? e.DomainDN : e.Parent.DN);
+                return e == null ? "" : (e.Parent == null ? DomainDN : e.Parent.DN);
             }
         }
 
@@ -429,22 +401,24 @@ namespace WebServices
             }
         }
 
+        // Every site of this hierarchy is a primary site, so a client is assigned to the site whose boundaries hold it.
         [WebMethod]
         public string GetSCCMAssignedSite()
         {
-            return AssignedSiteOf(CallerAddress);
+            return GetSCCMSite();
         }
 
         [WebMethod]
         public string GetSCCMAssignedSiteByIPAddress(string IPAddress)
         {
-            return AssignedSiteOf(IPAddress);
+            return GetSCCMSiteByIPAddress(IPAddress);
         }
 
+        // Each site's server is its server locator point.
         [WebMethod]
         public string[] GetSCCMServerLocatorPoints()
         {
-            lock (Sync) return SmsSites.Where(s => s.ServerLocatorPoint).Select(s => s.Server).ToArray();
+            lock (Sync) return SmsSites.Select(s => s.Server).ToArray();
         }
 
         [WebMethod]
@@ -509,7 +483,7 @@ namespace WebServices
             lock (Sync)
             {
                 Entry e = Find("user", UserName);
-                return e == null ? "" : (e.Parent == null ? e.DomainDN : e.Parent.DN);
+                return e == null ? "" : (e.Parent == null ? DomainDN : e.Parent.DN);
             }
         }
 

@@ -1,11 +1,10 @@
 // Stand-in for the SCCM (OSD deployment) web service that MDTWSTool calls through its proxy
 // MDTWebServiceSCCM.OSDDeploymentMDTDeployment (namespace http://deploymentservice.example/OSDDeployment): the computers,
 // collections, packages, task sequences, advertisements and computer associations of site PS1, kept in memory while the
-// host runs. A site code that names no site with a provider finds nothing.
+// host runs. A site code other than PS1 finds nothing.
 using System;
 using System.Collections.Generic;
 using System.Linq;
-using System.Net;
 using System.Reflection;
 using System.Text.RegularExpressions;
 using System.Web.Services;
@@ -24,9 +23,8 @@ namespace WebServices
 
         class Collection
         {
-            public string CollectionID, Name, Comment = "";
+            public string CollectionID, Name;
             public List<int> Members = new List<int>();
-            public List<string> SubCollections = new List<string>();
             public DateTime LastRefreshTime = DateTime.Now;
         }
 
@@ -39,14 +37,13 @@ namespace WebServices
 
         class Advertisement
         {
-            public string AdvertisementID, AdvertisementName, CollectionID, PackageID, ProgramName = "*";
+            public string AdvertisementID, AdvertisementName, CollectionID, PackageID;
         }
 
         class SmsSite
         {
-            public string Code, ParentCode;
+            public string Code;
             public string[] Boundaries;
-            public bool HasProvider;
             public List<Resource> Resources = new List<Resource>();
             public List<Collection> Collections = new List<Collection>();
             public List<Package> Packages = new List<Package>();
@@ -59,20 +56,17 @@ namespace WebServices
 
         static OSDDeployment()
         {
-            SmsSite ps1 = new SmsSite { Code = "PS1", ParentCode = "", Boundaries = new[] { "127.0.0.0/8", "192.168.1.0/24" }, HasProvider = true };
+            SmsSite ps1 = new SmsSite { Code = "PS1", Boundaries = new[] { "127.0.0.0/8" } };
             Sites.Add(ps1);
-            Sites.Add(new SmsSite { Code = "BR1", ParentCode = "PS1", Boundaries = new[] { "10.20.0.0/16" } });
             ps1.Resources.Add(new Resource { ResourceID = 16777220, Name = "PC001", MacAddress = "00:11:22:33:44:55", SMBIOSGUID = "4C4C4544-0031-3010-8000-B2C04F4A4B31", Approved = true, LastPXEAdvertisementID = "PS120001" });
             ps1.Resources.Add(new Resource { ResourceID = 16777221, Name = "PC002", MacAddress = "00:11:22:33:44:66", SMBIOSGUID = "4C4C4544-0032-3010-8000-B2C04F4A4B32" });
             ps1.Collections.Add(new Collection { CollectionID = "SMS00001", Name = "All Systems", Members = { 16777220, 16777221 } });
-            ps1.Collections.Add(new Collection { CollectionID = "PS100010", Name = "Deploy Windows 7", Members = { 16777220 }, SubCollections = { "PS100012" } });
+            ps1.Collections.Add(new Collection { CollectionID = "PS100010", Name = "Deploy Windows 7", Members = { 16777220 } });
             ps1.Collections.Add(new Collection { CollectionID = "PS100011", Name = "Office 2010", Members = { 16777221 } });
-            ps1.Collections.Add(new Collection { CollectionID = "PS100012", Name = "Deploy Windows 7 - Pilot" });
             ps1.Packages.Add(new Package { PackageID = "PS100001", Name = "Boot image (x86)" });
             ps1.Packages.Add(new Package { PackageID = "PS100002", Name = "Windows 7 Enterprise" });
-            ps1.Packages.Add(new Package { PackageID = "PS100003", Name = "Toolkit Package" });
             ps1.Packages.Add(new Package { PackageID = "PS100004", Name = "Office 2010", State = "Install Pending" });
-            ps1.Packages.Add(new Package { PackageID = "PS100005", Name = "Deploy Windows 7", Description = "Windows 7 with MDT", BootImageID = "PS100001", IsTaskSequence = true, References = { "PS100001", "PS100002", "PS100003", "PS100004" } });
+            ps1.Packages.Add(new Package { PackageID = "PS100005", Name = "Deploy Windows 7", Description = "Windows 7 deployment", BootImageID = "PS100001", IsTaskSequence = true, References = { "PS100001", "PS100002", "PS100004" } });
             ps1.Packages.Add(new Package { PackageID = "PS100006", Name = "Install Office", Description = "Office only", IsTaskSequence = true, References = { "PS100004" } });
             ps1.Advertisements.Add(new Advertisement { AdvertisementID = "PS120001", AdvertisementName = "Deploy Windows 7", CollectionID = "PS100010", PackageID = "PS100005" });
             ps1.Advertisements.Add(new Advertisement { AdvertisementID = "PS120002", AdvertisementName = "Install Office", CollectionID = "PS100011", PackageID = "PS100006" });
@@ -80,7 +74,7 @@ namespace WebServices
 
         static SmsSite SiteOf(string siteCode)
         {
-            return Sites.FirstOrDefault(s => s.HasProvider && string.Equals(s.Code, (siteCode ?? "").Trim(), StringComparison.OrdinalIgnoreCase));
+            return Sites.FirstOrDefault(s => string.Equals(s.Code, (siteCode ?? "").Trim(), StringComparison.OrdinalIgnoreCase));
         }
 
         static bool Same(string a, string b)
@@ -187,22 +181,6 @@ namespace WebServices
         static bool HasOSD(SmsSite site, Resource r, string collectionID)
         {
             return r != null && OSDCollections(site).Any(c => (collectionID == null || Same(c.CollectionID, collectionID)) && c.Members.Contains(r.ResourceID));
-        }
-
-        static bool InSubnet(string ip, string subnet)
-        {
-            IPAddress a, net;
-            string[] parts = subnet.Split('/');
-            if (!IPAddress.TryParse((ip ?? "").Trim(), out a) || !IPAddress.TryParse(parts[0], out net)) return false;
-            byte[] x = a.GetAddressBytes(), y = net.GetAddressBytes();
-            if (x.Length != y.Length) return false;
-            int bits = int.Parse(parts[1]);
-            for (int i = 0; i < x.Length; i++)
-            {
-                int mask = (0xFF00 >> Math.Max(0, Math.Min(8, bits - i * 8))) & 0xFF;
-                if ((x[i] & mask) != (y[i] & mask)) return false;
-            }
-            return true;
         }
 
         [WebMethod]
@@ -345,16 +323,14 @@ namespace WebServices
             }
         }
 
-        // The site a client at IPAddress is assigned to: the site whose boundaries hold the address, or, for a secondary
-        // site, the primary site above it.
+        // The site a client at IPAddress is assigned to: the site whose boundaries hold the address.
         [WebMethod]
         public string GetAssignedSiteByIP(string IPAddress, string SiteCode)
         {
             lock (Sync)
             {
                 if (SiteOf(SiteCode) == null) return "";
-                SmsSite s = Sites.FirstOrDefault(x => x.Boundaries.Any(b => InSubnet(IPAddress, b)));
-                while (s != null && s.ParentCode != "") s = Sites.FirstOrDefault(p => p.Code == s.ParentCode);
+                SmsSite s = Sites.FirstOrDefault(x => x.Boundaries.Any(b => ActiveDirectory.InSubnet(IPAddress, b)));
                 return s == null ? "" : s.Code;
             }
         }
@@ -535,6 +511,7 @@ namespace WebServices
             lock (Sync) return FindResource(SiteOf(SiteCode), null, SMBIOSGUID, MacAddress) != null;
         }
 
+        // No collection here has subcollections, so IncludeSubcollections changes nothing.
         [WebMethod]
         public bool RefreshCollection(string CollectionID, bool IncludeSubcollections, string SiteCode)
         {
@@ -544,8 +521,6 @@ namespace WebServices
                 Collection c = FindCollection(site, CollectionID);
                 if (c == null) return false;
                 c.LastRefreshTime = DateTime.Now;
-                if (IncludeSubcollections)
-                    foreach (string sub in c.SubCollections) RefreshCollection(sub, true, SiteCode);
                 return true;
             }
         }

@@ -1,34 +1,29 @@
-// MDTWSTool (job W1 and the switch syntax Utility.Arguments reads), run as the built exe under mono. The exe is
-// copied with its settings pointing at 127.0.0.1:8185, where no service runs unless a test starts one.
-using System;
+// MDTWSTool (jobs W1-W5): the built exe, as its app.config has it, against the three SOAP stand-ins that
+// scripts/start.sh wsstubs serves on 127.0.0.1:8085. Each chain of calls reads what the calls before it changed.
 using System.Diagnostics;
 using System.IO;
 using System.Linq;
-using System.Net;
-using System.Threading;
 using Xunit;
 
 namespace CSharpTests
 {
-    public class MDTWSToolTests
+    public class WsStubs : StartedApp
     {
-        static readonly string Exe = CopyExe();
+        public WsStubs() : base("wsstubs") { }
+    }
 
-        static string CopyExe()
+    public class MDTWSToolTests : IClassFixture<WsStubs>
+    {
+        readonly string exe;
+
+        public MDTWSToolTests(WsStubs stubs)
         {
-            var root = new DirectoryInfo(AppContext.BaseDirectory);
-            while (!File.Exists(Path.Combine(root.FullName, "Backend.slnx"))) root = root.Parent;
-            string bin = Path.Combine(root.FullName, "006_MDTWSTool", "src", "bin", "Debug");
-            string dir = Path.Combine(Path.GetTempPath(), "MDTWSToolTests");
-            Directory.CreateDirectory(dir);
-            File.Copy(Path.Combine(bin, "MDTWSTool.exe"), Path.Combine(dir, "MDTWSTool.exe"), true);
-            File.WriteAllText(Path.Combine(dir, "MDTWSTool.exe.config"), File.ReadAllText(Path.Combine(bin, "MDTWSTool.exe.config")).Replace(":8085/", ":8185/"));
-            return Path.Combine(dir, "MDTWSTool.exe");
+            exe = Path.Combine(stubs.Root, "006_MDTWSTool", "src", "bin", "Debug", "MDTWSTool.exe");
         }
 
-        static string Run(params string[] args)
+        string Run(params string[] args)
         {
-            var psi = new ProcessStartInfo("mono", "\"" + Exe + "\" " + string.Join(" ", args.Select(a => "\"" + a + "\"")))
+            var psi = new ProcessStartInfo("mono", "\"" + exe + "\" " + string.Join(" ", args.Select(a => "\"" + a + "\"")))
             { UseShellExecute = false, RedirectStandardOutput = true };
             using (var p = Process.Start(psi))
             {
@@ -45,35 +40,44 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void SwitchesReachTheServiceAsTyped()
+        public void ActiveDirectoryMove()
         {
-            // An absent switch calls nothing; a bare switch is present, is kept beside another, and its call's
-            // exception is printed when no service answers.
-            Assert.Equal("", Run("/NoSuchSwitch=1"));
-            Assert.StartsWith("System.Net.WebException", Run("/NoSuchSwitch=1", "/GetADSites"));
             // The value is everything after the first '=', split on ';' only.
-            var listener = new HttpListener();
-            listener.Prefixes.Add("http://127.0.0.1:8185/");
-            listener.Start();
-            try
-            {
-                string body = null;
-                var serve = new Thread(() =>
-                {
-                    var c = listener.GetContext();
-                    body = new StreamReader(c.Request.InputStream).ReadToEnd();
-                    c.Response.StatusCode = 500;
-                    c.Response.Close();
-                });
-                serve.Start();
-                Run("/MoveComputerToOU=COMPUTER001;OU=Computers,DC=contoso,DC=com");
-                Assert.True(serve.Join(10000));
-                Assert.Contains("<MoveComputerToOU xmlns=\"http://deploymentservice.example/ActiveDirectory\"><ComputerName>COMPUTER001</ComputerName><OU>OU=Computers,DC=contoso,DC=com</OU></MoveComputerToOU>", body);
-            }
-            finally
-            {
-                listener.Close();
-            }
+            Assert.Equal("True\n", Run("/MoveComputerToOU=PC002;OU=Workstations,DC=example,DC=local"));
+            Assert.Equal("OU=Workstations,DC=example,DC=local\n", Run("/GetComputerParentPath=PC002"));
+            // An unknown switch calls nothing; bare switches are present, and all of them run, in Program's order.
+            Assert.Equal("Default-First-Site-Name\nexample.local\n", Run("/NoSuchSwitch=1", "/GetDomains", "/GetADSiteNames"));
+        }
+
+        [Fact]
+        public void SccmCollectionMembership()
+        {
+            Assert.Equal("PC001\n", Run("/GetCollectionMembers=PS100010;PS1"));
+            Assert.Equal("True\n", Run("/AddComputerToCollection=PC002;;PS100010;PS1"));
+            Assert.Equal("PC001\nPC002\n", Run("/GetCollectionMembers=PS100010;PS1"));
+        }
+
+        [Fact]
+        public void MdtComputerIdentity()
+        {
+            // AddComputer also reaches the SCCM stand-in (Program's SCCM block reads the same switch): the MDT ID is the last line.
+            string id = Run("/AddComputer=SN-W4;AT-W4;00:11:22:33:44:AA;UUID-W4;W4 desk").Trim().Split('\n').Last();
+            Assert.Equal(id + "\n", Run("/GetComputerID=;;00-11-22-33-44-aa;"));
+            string identity = "AT-W4;W4 desk;" + id + ";00:11:22:33:44:AA;SN-W4;UUID-W4\n";
+            Assert.Equal(identity, Run("/GetComputer=" + id));
+            Assert.Contains(identity, Run("/GetComputers"));
+        }
+
+        [Fact]
+        public void EmptyResultPrintsUsage()
+        {
+            Assert.Equal("Syntax for GetComputerDescription should be:\nSystem.String GetComputerDescription(System.String)\n", Run("/GetComputerDescription=PC002"));
+        }
+
+        [Fact]
+        public void MissingPartPrintsException()
+        {
+            Assert.StartsWith("System.IndexOutOfRangeException", Run("/AddComputerToGroup=PC001"));
         }
     }
 }

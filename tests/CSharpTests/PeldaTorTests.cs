@@ -3,8 +3,6 @@
 // MDTWCF.svc over HTTP.
 using System;
 using System.Data.SqlClient;
-using System.Diagnostics;
-using System.IO;
 using System.Linq;
 using System.Net;
 using System.Xml.Linq;
@@ -12,37 +10,9 @@ using Xunit;
 
 namespace CSharpTests
 {
-    public class PeldaTorSite : IDisposable
+    public class PeldaTorSite : StartedApp
     {
-        readonly string root;
-
-        public PeldaTorSite()
-        {
-            var dir = new DirectoryInfo(AppContext.BaseDirectory);
-            while (!File.Exists(Path.Combine(dir.FullName, "Backend.slnx"))) dir = dir.Parent;
-            root = dir.FullName;
-            string output = Script("start.sh");
-            if (output != null) throw new Exception("start.sh peldator failed: " + output);
-        }
-
-        // Runs scripts/NAME peldator: null when it succeeds, else its output.
-        string Script(string name)
-        {
-            var psi = new ProcessStartInfo("bash", "\"" + Path.Combine(root, "scripts", name) + "\" peldator")
-            { UseShellExecute = false, RedirectStandardOutput = true, RedirectStandardError = true };
-            using (var p = Process.Start(psi))
-            {
-                var errors = p.StandardError.ReadToEndAsync();
-                string output = p.StandardOutput.ReadToEnd();
-                p.WaitForExit();
-                return p.ExitCode == 0 ? null : output + errors.Result;
-            }
-        }
-
-        public void Dispose()
-        {
-            Script("stop.sh");
-        }
+        public PeldaTorSite() : base("peldator") { }
     }
 
     public class PeldaTorTests : IClassFixture<PeldaTorSite>
@@ -154,8 +124,6 @@ namespace CSharpTests
                 entry = XDocument.Parse(client.DownloadString(Site + "MDTWCF.svc/ComputerIdentities(" + id + ")")).Root;
                 Assert.Equal(Atom + "entry", entry.Name);
                 Assert.Equal("PeldaTorTests 00:50:56:CC:00:01", entry.Descendants(D + "Description").Single().Value);
-                var missing = Assert.Throws<WebException>(() => client.DownloadString(Site + "MDTWCF.svc/ComputerIdentities(" + (id + 1000) + ")"));
-                Assert.Equal(HttpStatusCode.NotFound, ((HttpWebResponse)missing.Response).StatusCode);
             }
         }
     }

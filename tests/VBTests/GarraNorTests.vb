@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.IO
 Imports System.Net
 Imports System.Text.RegularExpressions
 
@@ -19,75 +17,25 @@ Public Class GarraNorSite
 
     ''' <summary>Inserts a location with its default gateway; returns its ID.</summary>
     Public Function AddLocation(location As String, maintenance As String, gateway As String) As Integer
-        Using connection As New SqlConnection(Database)
-            connection.Open()
-            Dim insert As New SqlCommand("INSERT INTO LocationIdentity (Location, Maintenance) VALUES (@Location, @Maintenance)", connection)
-            insert.Parameters.AddWithValue("@Location", location)
-            insert.Parameters.AddWithValue("@Maintenance", maintenance)
-            insert.ExecuteNonQuery()
-            Dim query As New SqlCommand("SELECT ID FROM LocationIdentity WHERE Location = @Location", connection)
-            query.Parameters.AddWithValue("@Location", location)
-            Dim id = CInt(query.ExecuteScalar())
-            Dim gatewayInsert As New SqlCommand("INSERT INTO LocationIdentity_DefaultGateway (ID, DefaultGateway) VALUES (@ID, @DefaultGateway)", connection)
-            gatewayInsert.Parameters.AddWithValue("@ID", id)
-            gatewayInsert.Parameters.AddWithValue("@DefaultGateway", gateway)
-            gatewayInsert.ExecuteNonQuery()
-            Return id
-        End Using
+        Sql(Database, "INSERT INTO LocationIdentity (Location, Maintenance) VALUES (@p0, @p1)", location, maintenance)
+        Dim id = CInt(Sql(Database, "SELECT ID FROM LocationIdentity WHERE Location = @p0", location))
+        Sql(Database, "INSERT INTO LocationIdentity_DefaultGateway (ID, DefaultGateway) VALUES (@p0, @p1)", id, gateway)
+        Return id
     End Function
 
     Public Function Maintenance(id As Integer) As String
-        Using connection As New SqlConnection(Database)
-            connection.Open()
-            Dim query As New SqlCommand("SELECT Maintenance FROM LocationIdentity WHERE ID = @ID", connection)
-            query.Parameters.AddWithValue("@ID", id)
-            Return CStr(query.ExecuteScalar())
-        End Using
+        Return CStr(Sql(Database, "SELECT Maintenance FROM LocationIdentity WHERE ID = @p0", id))
     End Function
 
 End Class
 
-''' <summary>A browser of the site: keeps its cookies, does not follow redirects.</summary>
+''' <summary>A browser of the site, with Maintenance.asmx.</summary>
 Public Class GarraNorBrowser
-    Private ReadOnly cookies As New CookieContainer()
-    Public Status As HttpStatusCode
-    Public Location As String
-    Public Body As String
+    Inherits Browser
 
-    Public Function [Get](path As String) As GarraNorBrowser
-        Return Send(path, Nothing)
-    End Function
-
-    Public Function Post(path As String, form As String) As GarraNorBrowser
-        Return Send(path, form)
-    End Function
-
-    Private Function Send(path As String, form As String) As GarraNorBrowser
-        Dim request = CType(WebRequest.Create(GarraNorSite.Url & path), HttpWebRequest)
-        request.CookieContainer = cookies
-        request.AllowAutoRedirect = False
-        If form IsNot Nothing Then
-            request.Method = "POST"
-            request.ContentType = "application/x-www-form-urlencoded"
-            Using writer As New StreamWriter(request.GetRequestStream())
-                writer.Write(form)
-            End Using
-        End If
-        Dim response As HttpWebResponse
-        Try
-            response = CType(request.GetResponse(), HttpWebResponse)
-        Catch ex As WebException When ex.Response IsNot Nothing
-            response = CType(ex.Response, HttpWebResponse)
-        End Try
-        Using response
-            Status = response.StatusCode
-            Location = response.Headers("Location")
-            Using reader As New StreamReader(response.GetResponseStream())
-                Body = reader.ReadToEnd()
-            End Using
-        End Using
-        Return Me
-    End Function
+    Public Sub New()
+        MyBase.New(GarraNorSite.Url)
+    End Sub
 
     ''' <summary>Maintenance.asmx IsInMaintenanceMode over HTTP POST.</summary>
     Public Function IsInMaintenanceMode(gateway As String) As String

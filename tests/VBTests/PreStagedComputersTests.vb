@@ -1,5 +1,4 @@
 Imports System.Collections.Specialized
-Imports System.Data.SqlClient
 Imports System.Net
 Imports System.Text
 Imports System.Xml.Linq
@@ -23,18 +22,6 @@ Public Class PreStagedApp
         Next
         Using client As New WebClient()
             Return XElement.Parse(Encoding.UTF8.GetString(client.UploadValues("http://127.0.0.1:8084/Service1.asmx/" & method, form)))
-        End Using
-    End Function
-
-    ''' <summary>Runs SQL with @p0, @p1, ... on a database of the stand-in; the first column of the first row.</summary>
-    Public Shared Function Sql(ByVal database As String, ByVal text As String, ByVal ParamArray values() As Object) As Object
-        Using connection As New SqlConnection(database)
-            connection.Open()
-            Dim command As New SqlCommand(text, connection)
-            For i = 0 To values.Length - 1
-                command.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return command.ExecuteScalar()
         End Using
     End Function
 End Class

@@ -1,56 +1,19 @@
-Imports System.Data.SqlClient
-Imports System.Diagnostics
-Imports System.IO
 Imports TeltaRo
 
 ''' <summary>Class fixture: the SQL Server stand-in on port 14335 with fresh MDT, MDT2010_Prod and SCCM databases.</summary>
 Public Class TeltaRoDatabases
-    Implements IDisposable
+    Inherits StartedApp
 
     Public Const Server As String = "Data Source=127.0.0.1,14335;User ID=sa;Password=sa;Initial Catalog="
-    Private ReadOnly Root As String
 
     Public Sub New()
-        Root = AppDomain.CurrentDomain.BaseDirectory
-        Do Until File.Exists(Path.Combine(Root, "Backend.slnx"))
-            Root = Path.GetDirectoryName(Root.TrimEnd("/"c))
-        Loop
-        Bash("rm -rf run/teltaro-tests && start_sqlserver 14335 run/teltaro-tests 004_TeltaRo/src/Schema/MDT.sql 004_TeltaRo/src/Schema/MDT2010_Prod.sql stubs/SccmSite/SCCM.sql")
-    End Sub
-
-    Private Sub Bash(ByVal command As String)
-        Dim info As New ProcessStartInfo("bash", "-c ""source scripts/lib.sh && " & command & """")
-        info.WorkingDirectory = Root
-        info.UseShellExecute = False
-        info.RedirectStandardOutput = True
-        info.RedirectStandardError = True
-        Using p = Process.Start(info)
-            Dim errors = p.StandardError.ReadToEndAsync()
-            Dim output = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            If p.ExitCode <> 0 Then Throw New Exception(command & " failed: " & output & errors.Result)
-        End Using
+        MyBase.New("teltaro")
     End Sub
 
     ''' <summary>An EF connection string of a model embedded in TeltaRo, against one database of the stand-in.</summary>
     Public Shared Function Entities(ByVal model As String, ByVal database As String) As String
         Return String.Format("metadata=res://*/{0}.csdl|res://*/{0}.ssdl|res://*/{0}.msl;provider=System.Data.SqlClient;provider connection string=""{1}{2}""", model, Server, database)
     End Function
-
-    ''' <summary>Runs one SQL statement with parameters @p0, @p1, ... on a database of the stand-in.</summary>
-    Public Shared Sub Execute(ByVal database As String, ByVal sql As String, ByVal ParamArray values() As Object)
-        Using connection As New SqlConnection(Server & database), command As New SqlCommand(sql, connection)
-            For i = 0 To values.Length - 1
-                command.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            connection.Open()
-            command.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Bash("stop_app teltaro-tests")
-    End Sub
 
 End Class
 
@@ -86,11 +49,12 @@ Public Class TeltaRoTests
     ' T2: RetrievePackages returns the mappings of the programs the SCCM inventory lists for that MAC address only.
     <Fact>
     Public Sub RetrievePackagesMapsTheInventoriedPrograms()
-        TeltaRoDatabases.Execute("SCCM", "INSERT INTO dbo.v_GS_NETWORK_ADAPTER (ResourceID, MACAddress0) VALUES (@p0, @p1)", 7, "00:15:5D:00:00:21")
-        TeltaRoDatabases.Execute("SCCM", "INSERT INTO dbo.v_GS_ADD_REMOVE_PROGRAMS (ResourceID, ProdID0) VALUES (@p0, @p1)", 7, "{OFFICE}")
-        TeltaRoDatabases.Execute("SCCM", "INSERT INTO dbo.v_GS_ADD_REMOVE_PROGRAMS (ResourceID, ProdID0) VALUES (@p0, @p1)", 8, "{VIEWER}")
-        TeltaRoDatabases.Execute("MDT", "INSERT INTO dbo.PackageMapping (ARPName, Packages) VALUES (@p0, @p1)", "{OFFICE}", "PKG00001:Install Office")
-        TeltaRoDatabases.Execute("MDT", "INSERT INTO dbo.PackageMapping (ARPName, Packages) VALUES (@p0, @p1)", "{VIEWER}", "PKG00002:Install Viewer")
+        Dim sccm = TeltaRoDatabases.Server & "SCCM", mdtDatabase = TeltaRoDatabases.Server & "MDT"
+        TeltaRoDatabases.Sql(sccm, "INSERT INTO dbo.v_GS_NETWORK_ADAPTER (ResourceID, MACAddress0) VALUES (@p0, @p1)", 7, "00:15:5D:00:00:21")
+        TeltaRoDatabases.Sql(sccm, "INSERT INTO dbo.v_GS_ADD_REMOVE_PROGRAMS (ResourceID, ProdID0) VALUES (@p0, @p1)", 7, "{OFFICE}")
+        TeltaRoDatabases.Sql(sccm, "INSERT INTO dbo.v_GS_ADD_REMOVE_PROGRAMS (ResourceID, ProdID0) VALUES (@p0, @p1)", 8, "{VIEWER}")
+        TeltaRoDatabases.Sql(mdtDatabase, "INSERT INTO dbo.PackageMapping (ARPName, Packages) VALUES (@p0, @p1)", "{OFFICE}", "PKG00001:Install Office")
+        TeltaRoDatabases.Sql(mdtDatabase, "INSERT INTO dbo.PackageMapping (ARPName, Packages) VALUES (@p0, @p1)", "{VIEWER}", "PKG00002:Install Viewer")
         Using mdt As New MDT2010U1Entities(MdtModel)
             Dim packages = mdt.RetrievePackages("00:15:5D:00:00:21").ToList()
             Assert.Equal("{OFFICE}", packages.Single().ARPName)
