@@ -404,17 +404,6 @@ End Class
 Public Class PackageMapping
     Inherits ComplexObject
     '''<summary>
-    ''' Create a new PackageMapping object.
-    '''</summary>
-    '''<param name="aRPName">Initial value of ARPName.</param>
-    '''<param name="packages">Initial value of Packages.</param>
-    Public Shared Function CreatePackageMapping(aRPName As String, packages As String) As PackageMapping
-        Dim newPackageMapping As New PackageMapping()
-        newPackageMapping.ARPName = aRPName
-        newPackageMapping.Packages = packages
-        Return newPackageMapping
-    End Function
-    '''<summary>
     ''' There are no comments for Property ARPName in the schema.
     '''</summary>
     <EdmScalarPropertyAttribute(EntityKeyProperty:=False, IsNullable:=False)>

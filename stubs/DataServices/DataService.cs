@@ -49,6 +49,17 @@ namespace System.Data.Services
 
                 using (ODataMessageWriter writer = new ODataMessageWriter(response, settings, model))
                 {
+                    // Only reads are served: the access rules hold no write right.
+                    if (context.Request.HttpMethod != "GET" && context.Request.HttpMethod != "HEAD")
+                    {
+                        Error(writer, response, 403, "Forbidden");
+                        return;
+                    }
+                    if (context.Request.QueryString.AllKeys.Any(k => k != null && k.StartsWith("$")))
+                    {
+                        Error(writer, response, 501, "Query options are not supported.");
+                        return;
+                    }
                     if (path.Substring(end).Trim('/').Length == 0)
                     {
                         writer.WriteServiceDocument(new ODataWorkspace
@@ -65,7 +76,7 @@ namespace System.Data.Services
                     }
                     catch (ODataException e)
                     {
-                        Error(writer, response, 404, e.Message);
+                        Error(writer, response, e is ODataUnrecognizedPathException ? 404 : 400, e.Message);
                         return;
                     }
                     EntitySetSegment setSegment = odataPath.FirstSegment as EntitySetSegment;

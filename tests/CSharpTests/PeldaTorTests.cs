@@ -75,9 +75,9 @@ namespace CSharpTests
         public void GetComputerRolesReturnsOnlyThatMacsRoles()
         {
             int first = AddComputer("00:50:56:AA:00:01"), second = AddComputer("00:50:56:AA:00:02");
-            Sql("MDT", "INSERT INTO dbo.Settings_Roles (Type, ID, Sequence, Role) VALUES ('C', @p0, 1, @p1)", first, "Web server");
-            Sql("MDT", "INSERT INTO dbo.Settings_Roles (Type, ID, Sequence, Role) VALUES ('C', @p0, 2, @p1)", first, "File server");
-            Sql("MDT", "INSERT INTO dbo.Settings_Roles (Type, ID, Sequence, Role) VALUES ('C', @p0, 1, @p1)", second, "Print server");
+            Sql("MDT", "INSERT INTO dbo.Settings_Roles (Type, ID, Sequence, Role) VALUES (@p0, @p1, @p2, @p3)", "C", first, 1, "Web server");
+            Sql("MDT", "INSERT INTO dbo.Settings_Roles (Type, ID, Sequence, Role) VALUES (@p0, @p1, @p2, @p3)", "C", first, 2, "File server");
+            Sql("MDT", "INSERT INTO dbo.Settings_Roles (Type, ID, Sequence, Role) VALUES (@p0, @p1, @p2, @p3)", "C", second, 1, "Print server");
 
             var result = Soap("GetComputerRoles", new XElement(Ns + "MacAddress", "00:50:56:AA:00:01"));
 
@@ -124,6 +124,9 @@ namespace CSharpTests
                 entry = XDocument.Parse(client.DownloadString(Site + "MDTWCF.svc/ComputerIdentities(" + id + ")")).Root;
                 Assert.Equal(Atom + "entry", entry.Name);
                 Assert.Equal("PeldaTorTests 00:50:56:CC:00:01", entry.Descendants(D + "Description").Single().Value);
+
+                var refused = Assert.Throws<WebException>(() => client.UploadString(Site + "MDTWCF.svc/RoleIdentities", ""));
+                Assert.Equal(HttpStatusCode.Forbidden, ((HttpWebResponse)refused.Response).StatusCode);
             }
         }
     }

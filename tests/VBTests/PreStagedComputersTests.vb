@@ -61,8 +61,8 @@ Public Class PreStagedComputersTests
     Public Sub ListsTaskSequenceCollectionsAndAComputersAdverts()
         Assert.Equal("NO_COLLECTIONS_FOUND", Value(PreStagedApp.Post("JarmaDarakowikj"), "TSCOLLECTIONID"))
 
-        PreStagedApp.Sql(PreStagedApp.Sccm, "INSERT INTO v_TaskSequencePackage (PackageID, Name, Description, Category, TS_Type) VALUES ('PS100001', 'Windows 7', 'Deploys Windows 7', 'OS', 2)")
-        PreStagedApp.Sql(PreStagedApp.Sccm, "INSERT INTO v_Advertisement (AdvertisementID, AdvertisementName, PackageID, CollectionID) VALUES ('PS120001', 'Windows 7 to all', 'PS100001', 'SMS00001')")
+        PreStagedApp.Sql(PreStagedApp.Sccm, "INSERT INTO v_TaskSequencePackage (PackageID, Name, Description, Category, TS_Type) VALUES (@p0, @p1, @p2, @p3, @p4)", "PS100001", "Windows 7", "Deploys Windows 7", "OS", 2)
+        PreStagedApp.Sql(PreStagedApp.Sccm, "INSERT INTO v_Advertisement (AdvertisementID, AdvertisementName, PackageID, CollectionID) VALUES (@p0, @p1, @p2, @p3)", "PS120001", "Windows 7 to all", "PS100001", "SMS00001")
         Dim collections = PreStagedApp.Post("JarmaDarakowikj")
         Assert.Equal("SMS00001", Value(collections, "TSCOLLECTIONID"))
         Assert.Equal("All Systems", Value(collections, "TSCOLLECTIONNAME"))
@@ -79,9 +79,9 @@ Public Class PreStagedComputersTests
     ' S5, S7 and S4: a configuration of the MDT database is listed; a MAC is not staged until the configuration gets it.
     <Fact>
     Public Sub PrestagesAConfiguration()
-        PreStagedApp.Sql(PreStagedApp.Mdt, "INSERT INTO ComputerIdentity (Description, AssetTag) VALUES ('Reception PC', 'A-1001')")
-        Dim ident = CInt(PreStagedApp.Sql(PreStagedApp.Mdt, "SELECT ID FROM ComputerIdentity WHERE AssetTag = 'A-1001'"))
-        PreStagedApp.Sql(PreStagedApp.Mdt, "INSERT INTO Settings (Type, ID, OSInstall) VALUES ('C', @p0, 'YES')", ident)
+        PreStagedApp.Sql(PreStagedApp.Mdt, "INSERT INTO ComputerIdentity (Description, AssetTag) VALUES (@p0, @p1)", "Reception PC", "A-1001")
+        Dim ident = CInt(PreStagedApp.Sql(PreStagedApp.Mdt, "SELECT ID FROM ComputerIdentity WHERE AssetTag = @p0", "A-1001"))
+        PreStagedApp.Sql(PreStagedApp.Mdt, "INSERT INTO Settings (Type, ID, OSInstall) VALUES (@p0, @p1, @p2)", "C", ident, "YES")
 
         Assert.Contains(PreStagedApp.Post("GetConfigurations").Elements("ITEM"),
                         Function(item) item.Element("ConfigID").Value = ident.ToString() AndAlso item.Element("ConfigDescription").Value = "Reception PC")
