@@ -242,7 +242,7 @@ namespace MDTWSTool
 				}
 
 				// SCCM web service
-				if (arguments["AddComputer"] != null)
+				if (arguments["AddComputer"] != null && arguments["AddComputer"].Split(';').Length < 5)
 				{
 					string[] p = arguments["AddComputer"].Split(';');
 					Output(new string[] { sccmws.AddComputer(p[0], p[1], p[2], p[3]).ToString() }, "AddComputer");
@@ -444,9 +444,9 @@ namespace MDTWSTool
 					string[] p = arguments["AddApplicationToObject"].Split(';');
 					Output(new string[] { mdtws.AddApplicationToObject(Convert.ToInt32(p[0]), p[1], p[2]).ToString() }, "AddApplicationToObject");
 				}
-				// The five-part form used here also receives the value given for the service
+				// The five-part form goes here; a value with fewer parts goes to the service
 				// section's AddComputer.
-				if (arguments["AddComputer"] != null)
+				if (arguments["AddComputer"] != null && arguments["AddComputer"].Split(';').Length >= 5)
 				{
 					string[] p = arguments["AddComputer"].Split(';');
 					Output(new string[] { mdtws.AddComputer(p[0], p[1], p[2], p[3], p[4]).ToString() }, "AddComputer");

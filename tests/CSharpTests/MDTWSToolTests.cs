@@ -55,13 +55,15 @@ namespace CSharpTests
             Assert.Equal("PC001\n", Run("/GetCollectionMembers=PS100010;PS1"));
             Assert.Equal("True\n", Run("/AddComputerToCollection=PC002;;PS100010;PS1"));
             Assert.Equal("PC001\nPC002\n", Run("/GetCollectionMembers=PS100010;PS1"));
+            // Four parts go to the SCCM service alone: its resource ID, and no failed MDT call after it.
+            Assert.Matches("^[1-9][0-9]*\n$", Run("/AddComputer=PC-W2;;00:11:22:33:44:BB;PS1"));
         }
 
         [Fact]
         public void MdtComputerIdentity()
         {
-            // AddComputer also reaches the SCCM stand-in (Program's SCCM block reads the same switch): the MDT ID is the last line.
-            string id = Run("/AddComputer=SN-W4;AT-W4;00:11:22:33:44:AA;UUID-W4;W4 desk").Trim().Split('\n').Last();
+            // Five parts go to the MDT service alone: its ID is the only line.
+            string id = Run("/AddComputer=SN-W4;AT-W4;00:11:22:33:44:AA;UUID-W4;W4 desk").TrimEnd('\n');
             Assert.Equal(id + "\n", Run("/GetComputerID=;;00-11-22-33-44-aa;"));
             string identity = "AT-W4;W4 desk;" + id + ";00:11:22:33:44:AA;SN-W4;UUID-W4\n";
             Assert.Equal(identity, Run("/GetComputer=" + id));
