@@ -16,7 +16,7 @@ namespace MDTWSTool.MDTWebServiceMDT {
                 // subscriber is stored as is, and subscribing null leaves the list unchanged.
                 // Combine is typed as Delegate, so the result must be cast back to the handler
                 // type; the cast cannot fail here because both operands already have that type.
-                this.bv = ((AddMakeModelCompletedEventHandler)(System.Delegate.Combine(this.bv, value)));
+                this.addMakeModelCompleted = ((AddMakeModelCompletedEventHandler)(System.Delegate.Combine(this.addMakeModelCompleted, value)));
             }
             remove {
                 // Delegate.Remove drops only the last occurrence of value in the list. For
@@ -24,7 +24,7 @@ namespace MDTWSTool.MDTWebServiceMDT {
                 // leaves h1, h2. Removing a handler that was never added, or removing null,
                 // returns the list unchanged and does not throw. Removing the only remaining
                 // handler sets the field back to null.
-                this.bv = ((AddMakeModelCompletedEventHandler)(System.Delegate.Remove(this.bv, value)));
+                this.addMakeModelCompleted = ((AddMakeModelCompletedEventHandler)(System.Delegate.Remove(this.addMakeModelCompleted, value)));
             }
         }
         
@@ -33,12 +33,12 @@ namespace MDTWSTool.MDTWebServiceMDT {
             add {
                 // Delegates are immutable, so each add or remove builds a new list and assigns it.
                 // A copy of the field taken before this assignment still holds the old handlers.
-                this.bw = ((DeleteMakeModelCompletedEventHandler)(System.Delegate.Combine(this.bw, value)));
+                this.deleteMakeModelCompleted = ((DeleteMakeModelCompletedEventHandler)(System.Delegate.Combine(this.deleteMakeModelCompleted, value)));
             }
             remove {
                 // Handlers are matched by equality of target and method. To be able to remove a
                 // handler later, keep a reference to the same delegate that was added.
-                this.bw = ((DeleteMakeModelCompletedEventHandler)(System.Delegate.Remove(this.bw, value)));
+                this.deleteMakeModelCompleted = ((DeleteMakeModelCompletedEventHandler)(System.Delegate.Remove(this.deleteMakeModelCompleted, value)));
             }
         }
         
@@ -47,10 +47,10 @@ namespace MDTWSTool.MDTWebServiceMDT {
             add {
                 // Adding the same handler twice makes it run twice for each completion, and it
                 // must be removed twice to stop it running.
-                this.bx = ((DeleteMakeModelByIDCompletedEventHandler)(System.Delegate.Combine(this.bx, value)));
+                this.deleteMakeModelByIDCompleted = ((DeleteMakeModelByIDCompletedEventHandler)(System.Delegate.Combine(this.deleteMakeModelByIDCompleted, value)));
             }
             remove {
-                this.bx = ((DeleteMakeModelByIDCompletedEventHandler)(System.Delegate.Remove(this.bx, value)));
+                this.deleteMakeModelByIDCompleted = ((DeleteMakeModelByIDCompletedEventHandler)(System.Delegate.Remove(this.deleteMakeModelByIDCompleted, value)));
             }
         }
         
@@ -59,210 +59,210 @@ namespace MDTWSTool.MDTWebServiceMDT {
             add {
                 // Combining lists keeps the order of subscription, so handlers run in the order
                 // they were added.
-                this.bz = ((GetMakeModelCompletedEventHandler)(System.Delegate.Combine(this.bz, value)));
+                this.getMakeModelCompleted = ((GetMakeModelCompletedEventHandler)(System.Delegate.Combine(this.getMakeModelCompleted, value)));
             }
             remove {
-                this.bz = ((GetMakeModelCompletedEventHandler)(System.Delegate.Remove(this.bz, value)));
+                this.getMakeModelCompleted = ((GetMakeModelCompletedEventHandler)(System.Delegate.Remove(this.getMakeModelCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetMakeModelsCompletedEventHandler GetMakeModelsCompleted {
             add {
-                this.ca = ((GetMakeModelsCompletedEventHandler)(System.Delegate.Combine(this.ca, value)));
+                this.getMakeModelsCompleted = ((GetMakeModelsCompletedEventHandler)(System.Delegate.Combine(this.getMakeModelsCompleted, value)));
             }
             remove {
-                this.ca = ((GetMakeModelsCompletedEventHandler)(System.Delegate.Remove(this.ca, value)));
+                this.getMakeModelsCompleted = ((GetMakeModelsCompletedEventHandler)(System.Delegate.Remove(this.getMakeModelsCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetMakeModelIDCompletedEventHandler GetMakeModelIDCompleted {
             add {
-                this.cb = ((GetMakeModelIDCompletedEventHandler)(System.Delegate.Combine(this.cb, value)));
+                this.getMakeModelIDCompleted = ((GetMakeModelIDCompletedEventHandler)(System.Delegate.Combine(this.getMakeModelIDCompleted, value)));
             }
             remove {
-                this.cb = ((GetMakeModelIDCompletedEventHandler)(System.Delegate.Remove(this.cb, value)));
+                this.getMakeModelIDCompleted = ((GetMakeModelIDCompletedEventHandler)(System.Delegate.Remove(this.getMakeModelIDCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event UpdateMakeModelCompletedEventHandler UpdateMakeModelCompleted {
             add {
-                this.cc = ((UpdateMakeModelCompletedEventHandler)(System.Delegate.Combine(this.cc, value)));
+                this.updateMakeModelCompleted = ((UpdateMakeModelCompletedEventHandler)(System.Delegate.Combine(this.updateMakeModelCompleted, value)));
             }
             remove {
-                this.cc = ((UpdateMakeModelCompletedEventHandler)(System.Delegate.Remove(this.cc, value)));
+                this.updateMakeModelCompleted = ((UpdateMakeModelCompletedEventHandler)(System.Delegate.Remove(this.updateMakeModelCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event AddRoleCompletedEventHandler AddRoleCompleted {
             add {
-                this.cd = ((AddRoleCompletedEventHandler)(System.Delegate.Combine(this.cd, value)));
+                this.addRoleCompleted = ((AddRoleCompletedEventHandler)(System.Delegate.Combine(this.addRoleCompleted, value)));
             }
             remove {
-                this.cd = ((AddRoleCompletedEventHandler)(System.Delegate.Remove(this.cd, value)));
+                this.addRoleCompleted = ((AddRoleCompletedEventHandler)(System.Delegate.Remove(this.addRoleCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event AddRoleToObjectCompletedEventHandler AddRoleToObjectCompleted {
             add {
-                this.ce = ((AddRoleToObjectCompletedEventHandler)(System.Delegate.Combine(this.ce, value)));
+                this.addRoleToObjectCompleted = ((AddRoleToObjectCompletedEventHandler)(System.Delegate.Combine(this.addRoleToObjectCompleted, value)));
             }
             remove {
-                this.ce = ((AddRoleToObjectCompletedEventHandler)(System.Delegate.Remove(this.ce, value)));
+                this.addRoleToObjectCompleted = ((AddRoleToObjectCompletedEventHandler)(System.Delegate.Remove(this.addRoleToObjectCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event AddRoleToObjectByIDCompletedEventHandler AddRoleToObjectByIDCompleted {
             add {
-                this.cf = ((AddRoleToObjectByIDCompletedEventHandler)(System.Delegate.Combine(this.cf, value)));
+                this.addRoleToObjectByIDCompleted = ((AddRoleToObjectByIDCompletedEventHandler)(System.Delegate.Combine(this.addRoleToObjectByIDCompleted, value)));
             }
             remove {
-                this.cf = ((AddRoleToObjectByIDCompletedEventHandler)(System.Delegate.Remove(this.cf, value)));
+                this.addRoleToObjectByIDCompleted = ((AddRoleToObjectByIDCompletedEventHandler)(System.Delegate.Remove(this.addRoleToObjectByIDCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event DeleteAllRolesFromObjectCompletedEventHandler DeleteAllRolesFromObjectCompleted {
             add {
-                this.cg = ((DeleteAllRolesFromObjectCompletedEventHandler)(System.Delegate.Combine(this.cg, value)));
+                this.deleteAllRolesFromObjectCompleted = ((DeleteAllRolesFromObjectCompletedEventHandler)(System.Delegate.Combine(this.deleteAllRolesFromObjectCompleted, value)));
             }
             remove {
-                this.cg = ((DeleteAllRolesFromObjectCompletedEventHandler)(System.Delegate.Remove(this.cg, value)));
+                this.deleteAllRolesFromObjectCompleted = ((DeleteAllRolesFromObjectCompletedEventHandler)(System.Delegate.Remove(this.deleteAllRolesFromObjectCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event DeleteRoleCompletedEventHandler DeleteRoleCompleted {
             add {
-                this.ch = ((DeleteRoleCompletedEventHandler)(System.Delegate.Combine(this.ch, value)));
+                this.deleteRoleCompleted = ((DeleteRoleCompletedEventHandler)(System.Delegate.Combine(this.deleteRoleCompleted, value)));
             }
             remove {
-                this.ch = ((DeleteRoleCompletedEventHandler)(System.Delegate.Remove(this.ch, value)));
+                this.deleteRoleCompleted = ((DeleteRoleCompletedEventHandler)(System.Delegate.Remove(this.deleteRoleCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event DeleteRoleByIDCompletedEventHandler DeleteRoleByIDCompleted {
             add {
-                this.ci = ((DeleteRoleByIDCompletedEventHandler)(System.Delegate.Combine(this.ci, value)));
+                this.deleteRoleByIDCompleted = ((DeleteRoleByIDCompletedEventHandler)(System.Delegate.Combine(this.deleteRoleByIDCompleted, value)));
             }
             remove {
-                this.ci = ((DeleteRoleByIDCompletedEventHandler)(System.Delegate.Remove(this.ci, value)));
+                this.deleteRoleByIDCompleted = ((DeleteRoleByIDCompletedEventHandler)(System.Delegate.Remove(this.deleteRoleByIDCompleted, value)));
             }
         }
 
         /// <remarks/>
         public event DeleteRoleFromObjectCompletedEventHandler DeleteRoleFromObjectCompleted {
             add {
-                this.cj = ((DeleteRoleFromObjectCompletedEventHandler)(System.Delegate.Combine(this.cj, value)));
+                this.deleteRoleFromObjectCompleted = ((DeleteRoleFromObjectCompletedEventHandler)(System.Delegate.Combine(this.deleteRoleFromObjectCompleted, value)));
             }
             remove {
-                this.cj = ((DeleteRoleFromObjectCompletedEventHandler)(System.Delegate.Remove(this.cj, value)));
+                this.deleteRoleFromObjectCompleted = ((DeleteRoleFromObjectCompletedEventHandler)(System.Delegate.Remove(this.deleteRoleFromObjectCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event DeleteRoleFromObjectByIDCompletedEventHandler DeleteRoleFromObjectByIDCompleted {
             add {
-                this.ck = ((DeleteRoleFromObjectByIDCompletedEventHandler)(System.Delegate.Combine(this.ck, value)));
+                this.deleteRoleFromObjectByIDCompleted = ((DeleteRoleFromObjectByIDCompletedEventHandler)(System.Delegate.Combine(this.deleteRoleFromObjectByIDCompleted, value)));
             }
             remove {
-                this.ck = ((DeleteRoleFromObjectByIDCompletedEventHandler)(System.Delegate.Remove(this.ck, value)));
+                this.deleteRoleFromObjectByIDCompleted = ((DeleteRoleFromObjectByIDCompletedEventHandler)(System.Delegate.Remove(this.deleteRoleFromObjectByIDCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetRoleCompletedEventHandler GetRoleCompleted {
             add {
-                this.cl = ((GetRoleCompletedEventHandler)(System.Delegate.Combine(this.cl, value)));
+                this.getRoleCompleted = ((GetRoleCompletedEventHandler)(System.Delegate.Combine(this.getRoleCompleted, value)));
             }
             remove {
-                this.cl = ((GetRoleCompletedEventHandler)(System.Delegate.Remove(this.cl, value)));
+                this.getRoleCompleted = ((GetRoleCompletedEventHandler)(System.Delegate.Remove(this.getRoleCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetRoleIDCompletedEventHandler GetRoleIDCompleted {
             add {
-                this.cm = ((GetRoleIDCompletedEventHandler)(System.Delegate.Combine(this.cm, value)));
+                this.getRoleIDCompleted = ((GetRoleIDCompletedEventHandler)(System.Delegate.Combine(this.getRoleIDCompleted, value)));
             }
             remove {
-                this.cm = ((GetRoleIDCompletedEventHandler)(System.Delegate.Remove(this.cm, value)));
+                this.getRoleIDCompleted = ((GetRoleIDCompletedEventHandler)(System.Delegate.Remove(this.getRoleIDCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetRolesCompletedEventHandler GetRolesCompleted {
             add {
-                this.cn = ((GetRolesCompletedEventHandler)(System.Delegate.Combine(this.cn, value)));
+                this.getRolesCompleted = ((GetRolesCompletedEventHandler)(System.Delegate.Combine(this.getRolesCompleted, value)));
             }
             remove {
-                this.cn = ((GetRolesCompletedEventHandler)(System.Delegate.Remove(this.cn, value)));
+                this.getRolesCompleted = ((GetRolesCompletedEventHandler)(System.Delegate.Remove(this.getRolesCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event UpdateRoleCompletedEventHandler UpdateRoleCompleted {
             add {
-                this.co = ((UpdateRoleCompletedEventHandler)(System.Delegate.Combine(this.co, value)));
+                this.updateRoleCompleted = ((UpdateRoleCompletedEventHandler)(System.Delegate.Combine(this.updateRoleCompleted, value)));
             }
             remove {
-                this.co = ((UpdateRoleCompletedEventHandler)(System.Delegate.Remove(this.co, value)));
+                this.updateRoleCompleted = ((UpdateRoleCompletedEventHandler)(System.Delegate.Remove(this.updateRoleCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event AddRoleMappingCompletedEventHandler AddRoleMappingCompleted {
             add {
-                this.cp = ((AddRoleMappingCompletedEventHandler)(System.Delegate.Combine(this.cp, value)));
+                this.addRoleMappingCompleted = ((AddRoleMappingCompletedEventHandler)(System.Delegate.Combine(this.addRoleMappingCompleted, value)));
             }
             remove {
-                this.cp = ((AddRoleMappingCompletedEventHandler)(System.Delegate.Remove(this.cp, value)));
+                this.addRoleMappingCompleted = ((AddRoleMappingCompletedEventHandler)(System.Delegate.Remove(this.addRoleMappingCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event DeleteRoleMappingCompletedEventHandler DeleteRoleMappingCompleted {
             add {
-                this.cq = ((DeleteRoleMappingCompletedEventHandler)(System.Delegate.Combine(this.cq, value)));
+                this.deleteRoleMappingCompleted = ((DeleteRoleMappingCompletedEventHandler)(System.Delegate.Combine(this.deleteRoleMappingCompleted, value)));
             }
             remove {
-                this.cq = ((DeleteRoleMappingCompletedEventHandler)(System.Delegate.Remove(this.cq, value)));
+                this.deleteRoleMappingCompleted = ((DeleteRoleMappingCompletedEventHandler)(System.Delegate.Remove(this.deleteRoleMappingCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event DeleteAllRoleMappingsCompletedEventHandler DeleteAllRoleMappingsCompleted {
             add {
-                this.cr = ((DeleteAllRoleMappingsCompletedEventHandler)(System.Delegate.Combine(this.cr, value)));
+                this.deleteAllRoleMappingsCompleted = ((DeleteAllRoleMappingsCompletedEventHandler)(System.Delegate.Combine(this.deleteAllRoleMappingsCompleted, value)));
             }
             remove {
-                this.cr = ((DeleteAllRoleMappingsCompletedEventHandler)(System.Delegate.Remove(this.cr, value)));
+                this.deleteAllRoleMappingsCompleted = ((DeleteAllRoleMappingsCompletedEventHandler)(System.Delegate.Remove(this.deleteAllRoleMappingsCompleted, value)));
             }
         }
 
         /// <remarks/>
         public event GetRoleMappingsCompletedEventHandler GetRoleMappingsCompleted {
             add {
-                this.cs = ((GetRoleMappingsCompletedEventHandler)(System.Delegate.Combine(this.cs, value)));
+                this.getRoleMappingsCompleted = ((GetRoleMappingsCompletedEventHandler)(System.Delegate.Combine(this.getRoleMappingsCompleted, value)));
             }
             remove {
-                this.cs = ((GetRoleMappingsCompletedEventHandler)(System.Delegate.Remove(this.cs, value)));
+                this.getRoleMappingsCompleted = ((GetRoleMappingsCompletedEventHandler)(System.Delegate.Remove(this.getRoleMappingsCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetRoleMappingsForRoleCompletedEventHandler GetRoleMappingsForRoleCompleted {
             add {
-                this.ct = ((GetRoleMappingsForRoleCompletedEventHandler)(System.Delegate.Combine(this.ct, value)));
+                this.getRoleMappingsForRoleCompleted = ((GetRoleMappingsForRoleCompletedEventHandler)(System.Delegate.Combine(this.getRoleMappingsForRoleCompleted, value)));
             }
             remove {
-                this.ct = ((GetRoleMappingsForRoleCompletedEventHandler)(System.Delegate.Remove(this.ct, value)));
+                this.getRoleMappingsForRoleCompleted = ((GetRoleMappingsForRoleCompletedEventHandler)(System.Delegate.Remove(this.getRoleMappingsForRoleCompleted, value)));
             }
         }
 
@@ -272,30 +272,30 @@ namespace MDTWSTool.MDTWebServiceMDT {
                 // The package events use the same pattern as the make/model and role events. Each
                 // event has its own field, so subscribing to one operation's completion never
                 // affects the handlers of another operation.
-                this.cu = ((AddPackageCompletedEventHandler)(System.Delegate.Combine(this.cu, value)));
+                this.addPackageCompleted = ((AddPackageCompletedEventHandler)(System.Delegate.Combine(this.addPackageCompleted, value)));
             }
             remove {
-                this.cu = ((AddPackageCompletedEventHandler)(System.Delegate.Remove(this.cu, value)));
+                this.addPackageCompleted = ((AddPackageCompletedEventHandler)(System.Delegate.Remove(this.addPackageCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event AddPackageToObjectCompletedEventHandler AddPackageToObjectCompleted {
             add {
-                this.cv = ((AddPackageToObjectCompletedEventHandler)(System.Delegate.Combine(this.cv, value)));
+                this.addPackageToObjectCompleted = ((AddPackageToObjectCompletedEventHandler)(System.Delegate.Combine(this.addPackageToObjectCompleted, value)));
             }
             remove {
-                this.cv = ((AddPackageToObjectCompletedEventHandler)(System.Delegate.Remove(this.cv, value)));
+                this.addPackageToObjectCompleted = ((AddPackageToObjectCompletedEventHandler)(System.Delegate.Remove(this.addPackageToObjectCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event AddPackageToObjectByIDCompletedEventHandler AddPackageToObjectByIDCompleted {
             add {
-                this.cw = ((AddPackageToObjectByIDCompletedEventHandler)(System.Delegate.Combine(this.cw, value)));
+                this.addPackageToObjectByIDCompleted = ((AddPackageToObjectByIDCompletedEventHandler)(System.Delegate.Combine(this.addPackageToObjectByIDCompleted, value)));
             }
             remove {
-                this.cw = ((AddPackageToObjectByIDCompletedEventHandler)(System.Delegate.Remove(this.cw, value)));
+                this.addPackageToObjectByIDCompleted = ((AddPackageToObjectByIDCompletedEventHandler)(System.Delegate.Remove(this.addPackageToObjectByIDCompleted, value)));
             }
         }
     }

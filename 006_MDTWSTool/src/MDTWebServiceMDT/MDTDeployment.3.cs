@@ -16,141 +16,141 @@ namespace MDTWSTool.MDTWebServiceMDT {
         public event DeleteAllPackagesFromObjectCompletedEventHandler DeleteAllPackagesFromObjectCompleted {
             // Adding works even when no handler is attached yet. A handler added twice is invoked
             // twice for a single completion, once per subscription.
-            add { cx += value; }
+            add { deleteAllPackagesFromObjectCompleted += value; }
             // Removal takes out one occurrence of the handler, the most recently added one.
             // Removing a handler that was never added leaves the list unchanged. Removing the last
             // one leaves the event with no subscribers.
-            remove { cx -= value; }
+            remove { deleteAllPackagesFromObjectCompleted -= value; }
         }
         
         public event DeletePackageCompletedEventHandler DeletePackageCompleted {
-            add { cy += value; }
-            remove { cy -= value; }
+            add { deletePackageCompleted += value; }
+            remove { deletePackageCompleted -= value; }
         }
         
         public event DeletePackageByIDCompletedEventHandler DeletePackageByIDCompleted {
-            add { cz += value; }
-            remove { cz -= value; }
+            add { deletePackageByIDCompleted += value; }
+            remove { deletePackageByIDCompleted -= value; }
         }
         
         public event DeletePackageFromObjectCompletedEventHandler DeletePackageFromObjectCompleted {
-            add { da += value; }
-            remove { da -= value; }
+            add { deletePackageFromObjectCompleted += value; }
+            remove { deletePackageFromObjectCompleted -= value; }
         }
         
         public event DeletePackageFromObjectByIDCompletedEventHandler DeletePackageFromObjectByIDCompleted {
-            add { db += value; }
-            remove { db -= value; }
+            add { deletePackageFromObjectByIDCompleted += value; }
+            remove { deletePackageFromObjectByIDCompleted -= value; }
         }
         
         public event GetPackageCompletedEventHandler GetPackageCompleted {
-            add { dc += value; }
-            remove { dc -= value; }
+            add { getPackageCompleted += value; }
+            remove { getPackageCompleted -= value; }
         }
         
         public event GetPackageIDCompletedEventHandler GetPackageIDCompleted {
-            add { dd += value; }
-            remove { dd -= value; }
+            add { getPackageIDCompleted += value; }
+            remove { getPackageIDCompleted -= value; }
         }
         
         public event GetPackagesCompletedEventHandler GetPackagesCompleted {
-            add { de += value; }
-            remove { de -= value; }
+            add { getPackagesCompleted += value; }
+            remove { getPackagesCompleted -= value; }
         }
         
         public event UpdatePackageCompletedEventHandler UpdatePackageCompleted {
-            add { df += value; }
-            remove { df -= value; }
+            add { updatePackageCompleted += value; }
+            remove { updatePackageCompleted -= value; }
         }
         
         public event AddPackageMappingCompletedEventHandler AddPackageMappingCompleted {
-            add { dg += value; }
-            remove { dg -= value; }
+            add { addPackageMappingCompleted += value; }
+            remove { addPackageMappingCompleted -= value; }
         }
         
         public event DeletePackageMappingCompletedEventHandler DeletePackageMappingCompleted {
-            add { dh += value; }
-            remove { dh -= value; }
+            add { deletePackageMappingCompleted += value; }
+            remove { deletePackageMappingCompleted -= value; }
         }
         
         public event DeleteAllPackageMappingsCompletedEventHandler DeleteAllPackageMappingsCompleted {
-            add { di += value; }
-            remove { di -= value; }
+            add { deleteAllPackageMappingsCompleted += value; }
+            remove { deleteAllPackageMappingsCompleted -= value; }
         }
         
         public event GetSettingCompletedEventHandler GetSettingCompleted {
-            add { dj += value; }
-            remove { dj -= value; }
+            add { getSettingCompleted += value; }
+            remove { getSettingCompleted -= value; }
         }
         
         public event SetSettingCompletedEventHandler SetSettingCompleted {
-            add { dk += value; }
-            remove { dk -= value; }
+            add { setSettingCompleted += value; }
+            remove { setSettingCompleted -= value; }
         }
         
         public event GetCustomSettingCompletedEventHandler GetCustomSettingCompleted {
-            add { dl += value; }
-            remove { dl -= value; }
+            add { getCustomSettingCompleted += value; }
+            remove { getCustomSettingCompleted -= value; }
         }
         
         public event SetCustomSettingCompletedEventHandler SetCustomSettingCompleted {
-            add { dm += value; }
-            remove { dm -= value; }
+            add { setCustomSettingCompleted += value; }
+            remove { setCustomSettingCompleted -= value; }
         }
         
         public event AddDefaultSettingsCompletedEventHandler AddDefaultSettingsCompleted {
-            add { dn += value; }
-            remove { dn -= value; }
+            add { addDefaultSettingsCompleted += value; }
+            remove { addDefaultSettingsCompleted -= value; }
         }
         
         public event DeleteSettingsFromObjectCompletedEventHandler DeleteSettingsFromObjectCompleted {
-            add { dp += value; }
-            remove { dp -= value; }
+            add { deleteSettingsFromObjectCompleted += value; }
+            remove { deleteSettingsFromObjectCompleted -= value; }
         }
         
         public event AddApplicationToObjectCompletedEventHandler AddApplicationToObjectCompleted {
-            add { dq += value; }
-            remove { dq -= value; }
+            add { addApplicationToObjectCompleted += value; }
+            remove { addApplicationToObjectCompleted -= value; }
         }
         
         public event DeleteAllApplicationsFromObjectCompletedEventHandler DeleteAllApplicationsFromObjectCompleted {
-            add { dr += value; }
-            remove { dr -= value; }
+            add { deleteAllApplicationsFromObjectCompleted += value; }
+            remove { deleteAllApplicationsFromObjectCompleted -= value; }
         }
         
         public event DeleteApplicationFromObjectCompletedEventHandler DeleteApplicationFromObjectCompleted {
-            add { ds += value; }
-            remove { ds -= value; }
+            add { deleteApplicationFromObjectCompleted += value; }
+            remove { deleteApplicationFromObjectCompleted -= value; }
         }
         
         public event AddAdministratorToObjectCompletedEventHandler AddAdministratorToObjectCompleted {
-            add { dt += value; }
-            remove { dt -= value; }
+            add { addAdministratorToObjectCompleted += value; }
+            remove { addAdministratorToObjectCompleted -= value; }
         }
         
         public event DeleteAllAdministratorsFromObjectCompletedEventHandler DeleteAllAdministratorsFromObjectCompleted {
-            add { du += value; }
-            remove { du -= value; }
+            add { deleteAllAdministratorsFromObjectCompleted += value; }
+            remove { deleteAllAdministratorsFromObjectCompleted -= value; }
         }
         
         public event DeleteAdministratorFromObjectCompletedEventHandler DeleteAdministratorFromObjectCompleted {
-            add { dv += value; }
-            remove { dv -= value; }
+            add { deleteAdministratorFromObjectCompleted += value; }
+            remove { deleteAdministratorFromObjectCompleted -= value; }
         }
         
         public event GetAdministratorsCompletedEventHandler GetAdministratorsCompleted {
-            add { dw += value; }
-            remove { dw -= value; }
+            add { getAdministratorsCompleted += value; }
+            remove { getAdministratorsCompleted -= value; }
         }
         
         public event AddDefaultGatewayCompletedEventHandler AddDefaultGatewayCompleted {
-            add { dx += value; }
-            remove { dx -= value; }
+            add { addDefaultGatewayCompleted += value; }
+            remove { addDefaultGatewayCompleted -= value; }
         }
         
         public event DeleteDefaultGatewayCompletedEventHandler DeleteDefaultGatewayCompleted {
-            add { dy += value; }
-            remove { dy -= value; }
+            add { deleteDefaultGatewayCompleted += value; }
+            remove { deleteDefaultGatewayCompleted -= value; }
         }
     }
 }

@@ -7,12 +7,12 @@ namespace MDTWSTool.MDTWebServiceMDT {
             // the first subscription needs no special case. The cast puts back the handler type
             // that Combine returns as plain Delegate.
             add {
-                this.dz = ((GetDefaultGatewaysCompletedEventHandler)(System.Delegate.Combine(this.dz, value)));
+                this.getDefaultGatewaysCompleted = ((GetDefaultGatewaysCompletedEventHandler)(System.Delegate.Combine(this.getDefaultGatewaysCompleted, value)));
             }
             // Delegate.Remove returns null once the last handler is gone. It leaves the field
             // unchanged when the handler was never added.
             remove {
-                this.dz = ((GetDefaultGatewaysCompletedEventHandler)(System.Delegate.Remove(this.dz, value)));
+                this.getDefaultGatewaysCompleted = ((GetDefaultGatewaysCompletedEventHandler)(System.Delegate.Remove(this.getDefaultGatewaysCompleted, value)));
             }
         }
         
@@ -21,80 +21,80 @@ namespace MDTWSTool.MDTWebServiceMDT {
             // Same add and remove pattern as GetDefaultGatewaysCompleted, kept in its own field so
             // each event has its own invocation list.
             add {
-                this.ea = ((GetDefaultGatewaysForLocationCompletedEventHandler)(System.Delegate.Combine(this.ea, value)));
+                this.getDefaultGatewaysForLocationCompleted = ((GetDefaultGatewaysForLocationCompletedEventHandler)(System.Delegate.Combine(this.getDefaultGatewaysForLocationCompleted, value)));
             }
             remove {
-                this.ea = ((GetDefaultGatewaysForLocationCompletedEventHandler)(System.Delegate.Remove(this.ea, value)));
+                this.getDefaultGatewaysForLocationCompleted = ((GetDefaultGatewaysForLocationCompletedEventHandler)(System.Delegate.Remove(this.getDefaultGatewaysForLocationCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event AddSCCMTaskSequenceCompletedEventHandler AddSCCMTaskSequenceCompleted {
             add {
-                this.eb = ((AddSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.eb, value)));
+                this.addSCCMTaskSequenceCompleted = ((AddSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.addSCCMTaskSequenceCompleted, value)));
             }
             remove {
-                this.eb = ((AddSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.eb, value)));
+                this.addSCCMTaskSequenceCompleted = ((AddSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.addSCCMTaskSequenceCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event DeleteSCCMTaskSequenceCompletedEventHandler DeleteSCCMTaskSequenceCompleted {
             add {
-                this.ec = ((DeleteSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.ec, value)));
+                this.deleteSCCMTaskSequenceCompleted = ((DeleteSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.deleteSCCMTaskSequenceCompleted, value)));
             }
             remove {
-                this.ec = ((DeleteSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.ec, value)));
+                this.deleteSCCMTaskSequenceCompleted = ((DeleteSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.deleteSCCMTaskSequenceCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetSCCMTaskSequenceCompletedEventHandler GetSCCMTaskSequenceCompleted {
             add {
-                this.ed = ((GetSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.ed, value)));
+                this.getSCCMTaskSequenceCompleted = ((GetSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.getSCCMTaskSequenceCompleted, value)));
             }
             remove {
-                this.ed = ((GetSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.ed, value)));
+                this.getSCCMTaskSequenceCompleted = ((GetSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.getSCCMTaskSequenceCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetSCCMTaskSequencesCompletedEventHandler GetSCCMTaskSequencesCompleted {
             add {
-                this.ee = ((GetSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Combine(this.ee, value)));
+                this.getSCCMTaskSequencesCompleted = ((GetSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Combine(this.getSCCMTaskSequencesCompleted, value)));
             }
             remove {
-                this.ee = ((GetSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Remove(this.ee, value)));
+                this.getSCCMTaskSequencesCompleted = ((GetSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Remove(this.getSCCMTaskSequencesCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetAssignedSCCMTaskSequencesCompletedEventHandler GetAssignedSCCMTaskSequencesCompleted {
             add {
-                this.ef = ((GetAssignedSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Combine(this.ef, value)));
+                this.getAssignedSCCMTaskSequencesCompleted = ((GetAssignedSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Combine(this.getAssignedSCCMTaskSequencesCompleted, value)));
             }
             remove {
-                this.ef = ((GetAssignedSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Remove(this.ef, value)));
+                this.getAssignedSCCMTaskSequencesCompleted = ((GetAssignedSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Remove(this.getAssignedSCCMTaskSequencesCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event GetAllSCCMTaskSequencesCompletedEventHandler GetAllSCCMTaskSequencesCompleted {
             add {
-                this.eg = ((GetAllSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Combine(this.eg, value)));
+                this.getAllSCCMTaskSequencesCompleted = ((GetAllSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Combine(this.getAllSCCMTaskSequencesCompleted, value)));
             }
             remove {
-                this.eg = ((GetAllSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Remove(this.eg, value)));
+                this.getAllSCCMTaskSequencesCompleted = ((GetAllSCCMTaskSequencesCompletedEventHandler)(System.Delegate.Remove(this.getAllSCCMTaskSequencesCompleted, value)));
             }
         }
         
         /// <remarks/>
         public event UpdateSCCMTaskSequenceCompletedEventHandler UpdateSCCMTaskSequenceCompleted {
             add {
-                this.eh = ((UpdateSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.eh, value)));
+                this.updateSCCMTaskSequenceCompleted = ((UpdateSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Combine(this.updateSCCMTaskSequenceCompleted, value)));
             }
             remove {
-                this.eh = ((UpdateSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.eh, value)));
+                this.updateSCCMTaskSequenceCompleted = ((UpdateSCCMTaskSequenceCompletedEventHandler)(System.Delegate.Remove(this.updateSCCMTaskSequenceCompleted, value)));
             }
         }
         
@@ -148,13 +148,13 @@ namespace MDTWSTool.MDTWebServiceMDT {
         /// </summary>
         private void OnAddComputerOperationCompleted(object arg) {
             // With no handler attached, the call's result and any error are dropped silently.
-            if ((this.be != null)) {
+            if ((this.addComputerCompleted != null)) {
                 // The cast holds because InvokeAsync always hands its callback an
                 // InvokeCompletedEventArgs.
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
                 // Results, Error, Cancelled and UserState pass through unchanged, so a handler can
                 // match a reply to the userState it supplied.
-                this.be(this, new AddComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.addComputerCompleted(this, new AddComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -192,9 +192,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         
         private void OnDeleteComputerOperationCompleted(object arg) {
             // As for AddComputer, a completion with no handler attached is discarded.
-            if ((this.bf != null)) {
+            if ((this.deleteComputerCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bf(this, new DeleteComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.deleteComputerCompleted(this, new DeleteComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -224,9 +224,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnDeleteComputerByIDOperationCompleted(object arg) {
-            if ((this.bg != null)) {
+            if ((this.deleteComputerByIDCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bg(this, new DeleteComputerByIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.deleteComputerByIDCompleted(this, new DeleteComputerByIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -256,9 +256,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnGetComputerOperationCompleted(object arg) {
-            if ((this.bh != null)) {
+            if ((this.getComputerCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bh(this, new GetComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.getComputerCompleted(this, new GetComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -290,9 +290,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnGetComputersOperationCompleted(object arg) {
-            if ((this.bi != null)) {
+            if ((this.getComputersCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bi(this, new GetComputersCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.getComputersCompleted(this, new GetComputersCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -329,9 +329,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnGetComputerIDOperationCompleted(object arg) {
-            if ((this.bj != null)) {
+            if ((this.getComputerIDCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bj(this, new GetComputerIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.getComputerIDCompleted(this, new GetComputerIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -360,9 +360,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnSearchComputerIDOperationCompleted(object arg) {
-            if ((this.bk != null)) {
+            if ((this.searchComputerIDCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bk(this, new SearchComputerIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.searchComputerIDCompleted(this, new SearchComputerIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -403,9 +403,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnUpdateComputerOperationCompleted(object arg) {
-            if ((this.bl != null)) {
+            if ((this.updateComputerCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bl(this, new UpdateComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.updateComputerCompleted(this, new UpdateComputerCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -445,9 +445,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnUpdateComputerByIDOperationCompleted(object arg) {
-            if ((this.bm != null)) {
+            if ((this.updateComputerByIDCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bm(this, new UpdateComputerByIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.updateComputerByIDCompleted(this, new UpdateComputerByIDCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -483,9 +483,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         }
         
         private void OnGetComputerRolesOperationCompleted(object arg) {
-            if ((this.bn != null)) {
+            if ((this.getComputerRolesCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bn(this, new GetComputerRolesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.getComputerRolesCompleted(this, new GetComputerRolesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
         
@@ -517,9 +517,9 @@ namespace MDTWSTool.MDTWebServiceMDT {
         private void OnAddLocationOperationCompleted(object arg) {
             // As for every completion in this class, nothing is raised and the outcome is lost
             // when no handler is attached.
-            if ((this.bo != null)) {
+            if ((this.addLocationCompleted != null)) {
                 System.Web.Services.Protocols.InvokeCompletedEventArgs invokeArgs = ((System.Web.Services.Protocols.InvokeCompletedEventArgs)(arg));
-                this.bo(this, new AddLocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
+                this.addLocationCompleted(this, new AddLocationCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState));
             }
         }
 

@@ -3,153 +3,153 @@ namespace MDTWSTool.MDTWebServiceMDT {
     
     public partial class MDTDeployment : System.Web.Services.Protocols.SoapHttpClientProtocol {
         
-        private AddComputerCompletedEventHandler be;
+        private AddComputerCompletedEventHandler addComputerCompleted;
         
-        private DeleteComputerCompletedEventHandler bf;
+        private DeleteComputerCompletedEventHandler deleteComputerCompleted;
         
-        private DeleteComputerByIDCompletedEventHandler bg;
+        private DeleteComputerByIDCompletedEventHandler deleteComputerByIDCompleted;
         
-        private GetComputerCompletedEventHandler bh;
+        private GetComputerCompletedEventHandler getComputerCompleted;
         
-        private GetComputersCompletedEventHandler bi;
+        private GetComputersCompletedEventHandler getComputersCompleted;
         
-        private GetComputerIDCompletedEventHandler bj;
+        private GetComputerIDCompletedEventHandler getComputerIDCompleted;
         
-        private SearchComputerIDCompletedEventHandler bk;
+        private SearchComputerIDCompletedEventHandler searchComputerIDCompleted;
         
-        private UpdateComputerCompletedEventHandler bl;
+        private UpdateComputerCompletedEventHandler updateComputerCompleted;
         
-        private UpdateComputerByIDCompletedEventHandler bm;
+        private UpdateComputerByIDCompletedEventHandler updateComputerByIDCompleted;
         
-        private GetComputerRolesCompletedEventHandler bn;
+        private GetComputerRolesCompletedEventHandler getComputerRolesCompleted;
         
-        private AddLocationCompletedEventHandler bo;
+        private AddLocationCompletedEventHandler addLocationCompleted;
         
-        private AddMakeModelCompletedEventHandler bv;
+        private AddMakeModelCompletedEventHandler addMakeModelCompleted;
         
-        private DeleteMakeModelCompletedEventHandler bw;
+        private DeleteMakeModelCompletedEventHandler deleteMakeModelCompleted;
         
-        private DeleteMakeModelByIDCompletedEventHandler bx;
+        private DeleteMakeModelByIDCompletedEventHandler deleteMakeModelByIDCompleted;
         
-        private GetMakeModelCompletedEventHandler bz;
+        private GetMakeModelCompletedEventHandler getMakeModelCompleted;
         
-        private GetMakeModelsCompletedEventHandler ca;
+        private GetMakeModelsCompletedEventHandler getMakeModelsCompleted;
         
-        private GetMakeModelIDCompletedEventHandler cb;
+        private GetMakeModelIDCompletedEventHandler getMakeModelIDCompleted;
         
-        private UpdateMakeModelCompletedEventHandler cc;
+        private UpdateMakeModelCompletedEventHandler updateMakeModelCompleted;
         
-        private AddRoleCompletedEventHandler cd;
+        private AddRoleCompletedEventHandler addRoleCompleted;
         
-        private AddRoleToObjectCompletedEventHandler ce;
+        private AddRoleToObjectCompletedEventHandler addRoleToObjectCompleted;
         
-        private AddRoleToObjectByIDCompletedEventHandler cf;
+        private AddRoleToObjectByIDCompletedEventHandler addRoleToObjectByIDCompleted;
         
-        private DeleteAllRolesFromObjectCompletedEventHandler cg;
+        private DeleteAllRolesFromObjectCompletedEventHandler deleteAllRolesFromObjectCompleted;
         
-        private DeleteRoleCompletedEventHandler ch;
+        private DeleteRoleCompletedEventHandler deleteRoleCompleted;
         
-        private DeleteRoleByIDCompletedEventHandler ci;
+        private DeleteRoleByIDCompletedEventHandler deleteRoleByIDCompleted;
         
-        private DeleteRoleFromObjectCompletedEventHandler cj;
+        private DeleteRoleFromObjectCompletedEventHandler deleteRoleFromObjectCompleted;
         
-        private DeleteRoleFromObjectByIDCompletedEventHandler ck;
+        private DeleteRoleFromObjectByIDCompletedEventHandler deleteRoleFromObjectByIDCompleted;
         
-        private GetRoleCompletedEventHandler cl;
+        private GetRoleCompletedEventHandler getRoleCompleted;
         
-        private GetRoleIDCompletedEventHandler cm;
+        private GetRoleIDCompletedEventHandler getRoleIDCompleted;
         
-        private GetRolesCompletedEventHandler cn;
+        private GetRolesCompletedEventHandler getRolesCompleted;
         
-        private UpdateRoleCompletedEventHandler co;
+        private UpdateRoleCompletedEventHandler updateRoleCompleted;
         
-        private AddRoleMappingCompletedEventHandler cp;
+        private AddRoleMappingCompletedEventHandler addRoleMappingCompleted;
         
-        private DeleteRoleMappingCompletedEventHandler cq;
+        private DeleteRoleMappingCompletedEventHandler deleteRoleMappingCompleted;
         
-        private DeleteAllRoleMappingsCompletedEventHandler cr;
+        private DeleteAllRoleMappingsCompletedEventHandler deleteAllRoleMappingsCompleted;
         
-        private GetRoleMappingsCompletedEventHandler cs;
+        private GetRoleMappingsCompletedEventHandler getRoleMappingsCompleted;
         
-        private GetRoleMappingsForRoleCompletedEventHandler ct;
+        private GetRoleMappingsForRoleCompletedEventHandler getRoleMappingsForRoleCompleted;
         
-        private AddPackageCompletedEventHandler cu;
+        private AddPackageCompletedEventHandler addPackageCompleted;
         
-        private AddPackageToObjectCompletedEventHandler cv;
+        private AddPackageToObjectCompletedEventHandler addPackageToObjectCompleted;
         
-        private AddPackageToObjectByIDCompletedEventHandler cw;
+        private AddPackageToObjectByIDCompletedEventHandler addPackageToObjectByIDCompleted;
         
-        private DeleteAllPackagesFromObjectCompletedEventHandler cx;
+        private DeleteAllPackagesFromObjectCompletedEventHandler deleteAllPackagesFromObjectCompleted;
         
-        private DeletePackageCompletedEventHandler cy;
+        private DeletePackageCompletedEventHandler deletePackageCompleted;
         
-        private DeletePackageByIDCompletedEventHandler cz;
+        private DeletePackageByIDCompletedEventHandler deletePackageByIDCompleted;
         
-        private DeletePackageFromObjectCompletedEventHandler da;
+        private DeletePackageFromObjectCompletedEventHandler deletePackageFromObjectCompleted;
         
-        private DeletePackageFromObjectByIDCompletedEventHandler db;
+        private DeletePackageFromObjectByIDCompletedEventHandler deletePackageFromObjectByIDCompleted;
         
-        private GetPackageCompletedEventHandler dc;
+        private GetPackageCompletedEventHandler getPackageCompleted;
         
-        private GetPackageIDCompletedEventHandler dd;
+        private GetPackageIDCompletedEventHandler getPackageIDCompleted;
         
-        private GetPackagesCompletedEventHandler de;
+        private GetPackagesCompletedEventHandler getPackagesCompleted;
         
-        private UpdatePackageCompletedEventHandler df;
+        private UpdatePackageCompletedEventHandler updatePackageCompleted;
         
-        private AddPackageMappingCompletedEventHandler dg;
+        private AddPackageMappingCompletedEventHandler addPackageMappingCompleted;
         
-        private DeletePackageMappingCompletedEventHandler dh;
+        private DeletePackageMappingCompletedEventHandler deletePackageMappingCompleted;
         
-        private DeleteAllPackageMappingsCompletedEventHandler di;
+        private DeleteAllPackageMappingsCompletedEventHandler deleteAllPackageMappingsCompleted;
         
-        private GetSettingCompletedEventHandler dj;
+        private GetSettingCompletedEventHandler getSettingCompleted;
         
-        private SetSettingCompletedEventHandler dk;
+        private SetSettingCompletedEventHandler setSettingCompleted;
         
-        private GetCustomSettingCompletedEventHandler dl;
+        private GetCustomSettingCompletedEventHandler getCustomSettingCompleted;
         
-        private SetCustomSettingCompletedEventHandler dm;
+        private SetCustomSettingCompletedEventHandler setCustomSettingCompleted;
         
-        private AddDefaultSettingsCompletedEventHandler dn;
+        private AddDefaultSettingsCompletedEventHandler addDefaultSettingsCompleted;
         
-        private DeleteSettingsFromObjectCompletedEventHandler dp;
+        private DeleteSettingsFromObjectCompletedEventHandler deleteSettingsFromObjectCompleted;
         
-        private AddApplicationToObjectCompletedEventHandler dq;
+        private AddApplicationToObjectCompletedEventHandler addApplicationToObjectCompleted;
         
-        private DeleteAllApplicationsFromObjectCompletedEventHandler dr;
+        private DeleteAllApplicationsFromObjectCompletedEventHandler deleteAllApplicationsFromObjectCompleted;
         
-        private DeleteApplicationFromObjectCompletedEventHandler ds;
+        private DeleteApplicationFromObjectCompletedEventHandler deleteApplicationFromObjectCompleted;
         
-        private AddAdministratorToObjectCompletedEventHandler dt;
+        private AddAdministratorToObjectCompletedEventHandler addAdministratorToObjectCompleted;
         
-        private DeleteAllAdministratorsFromObjectCompletedEventHandler du;
+        private DeleteAllAdministratorsFromObjectCompletedEventHandler deleteAllAdministratorsFromObjectCompleted;
         
-        private DeleteAdministratorFromObjectCompletedEventHandler dv;
+        private DeleteAdministratorFromObjectCompletedEventHandler deleteAdministratorFromObjectCompleted;
         
-        private GetAdministratorsCompletedEventHandler dw;
+        private GetAdministratorsCompletedEventHandler getAdministratorsCompleted;
         
-        private AddDefaultGatewayCompletedEventHandler dx;
+        private AddDefaultGatewayCompletedEventHandler addDefaultGatewayCompleted;
         
-        private DeleteDefaultGatewayCompletedEventHandler dy;
+        private DeleteDefaultGatewayCompletedEventHandler deleteDefaultGatewayCompleted;
         
-        private GetDefaultGatewaysCompletedEventHandler dz;
+        private GetDefaultGatewaysCompletedEventHandler getDefaultGatewaysCompleted;
         
-        private GetDefaultGatewaysForLocationCompletedEventHandler ea;
+        private GetDefaultGatewaysForLocationCompletedEventHandler getDefaultGatewaysForLocationCompleted;
         
-        private AddSCCMTaskSequenceCompletedEventHandler eb;
+        private AddSCCMTaskSequenceCompletedEventHandler addSCCMTaskSequenceCompleted;
         
-        private DeleteSCCMTaskSequenceCompletedEventHandler ec;
+        private DeleteSCCMTaskSequenceCompletedEventHandler deleteSCCMTaskSequenceCompleted;
         
-        private GetSCCMTaskSequenceCompletedEventHandler ed;
+        private GetSCCMTaskSequenceCompletedEventHandler getSCCMTaskSequenceCompleted;
         
-        private GetSCCMTaskSequencesCompletedEventHandler ee;
+        private GetSCCMTaskSequencesCompletedEventHandler getSCCMTaskSequencesCompleted;
         
-        private GetAssignedSCCMTaskSequencesCompletedEventHandler ef;
+        private GetAssignedSCCMTaskSequencesCompletedEventHandler getAssignedSCCMTaskSequencesCompleted;
         
-        private GetAllSCCMTaskSequencesCompletedEventHandler eg;
+        private GetAllSCCMTaskSequencesCompletedEventHandler getAllSCCMTaskSequencesCompleted;
         
-        private UpdateSCCMTaskSequenceCompletedEventHandler eh;
+        private UpdateSCCMTaskSequenceCompletedEventHandler updateSCCMTaskSequenceCompleted;
         
         /// <remarks/>
         [System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://deploymentservice.example/Deployment/AddAdministratorToObject", RequestNamespace="http://deploymentservice.example/Deployment", ResponseNamespace="http://deploymentservice.example/Deployment", Use=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)]

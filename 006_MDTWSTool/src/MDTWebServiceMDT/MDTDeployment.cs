@@ -208,27 +208,27 @@ namespace MDTWSTool.MDTWebServiceMDT {
             }
         }
 
-        public event AddComputerCompletedEventHandler AddComputerCompleted { add { be += value; } remove { be -= value; } }
+        public event AddComputerCompletedEventHandler AddComputerCompleted { add { addComputerCompleted += value; } remove { addComputerCompleted -= value; } }
         
-        public event DeleteComputerCompletedEventHandler DeleteComputerCompleted { add { bf += value; } remove { bf -= value; } }
+        public event DeleteComputerCompletedEventHandler DeleteComputerCompleted { add { deleteComputerCompleted += value; } remove { deleteComputerCompleted -= value; } }
         
-        public event DeleteComputerByIDCompletedEventHandler DeleteComputerByIDCompleted { add { bg += value; } remove { bg -= value; } }
+        public event DeleteComputerByIDCompletedEventHandler DeleteComputerByIDCompleted { add { deleteComputerByIDCompleted += value; } remove { deleteComputerByIDCompleted -= value; } }
         
-        public event GetComputerCompletedEventHandler GetComputerCompleted { add { bh += value; } remove { bh -= value; } }
+        public event GetComputerCompletedEventHandler GetComputerCompleted { add { getComputerCompleted += value; } remove { getComputerCompleted -= value; } }
 
-        public event GetComputersCompletedEventHandler GetComputersCompleted { add { bi += value; } remove { bi -= value; } }
+        public event GetComputersCompletedEventHandler GetComputersCompleted { add { getComputersCompleted += value; } remove { getComputersCompleted -= value; } }
         
-        public event GetComputerIDCompletedEventHandler GetComputerIDCompleted { add { bj += value; } remove { bj -= value; } }
+        public event GetComputerIDCompletedEventHandler GetComputerIDCompleted { add { getComputerIDCompleted += value; } remove { getComputerIDCompleted -= value; } }
         
-        public event SearchComputerIDCompletedEventHandler SearchComputerIDCompleted { add { bk += value; } remove { bk -= value; } }
+        public event SearchComputerIDCompletedEventHandler SearchComputerIDCompleted { add { searchComputerIDCompleted += value; } remove { searchComputerIDCompleted -= value; } }
         
-        public event UpdateComputerCompletedEventHandler UpdateComputerCompleted { add { bl += value; } remove { bl -= value; } }
+        public event UpdateComputerCompletedEventHandler UpdateComputerCompleted { add { updateComputerCompleted += value; } remove { updateComputerCompleted -= value; } }
         
-        public event UpdateComputerByIDCompletedEventHandler UpdateComputerByIDCompleted { add { bm += value; } remove { bm -= value; } }
+        public event UpdateComputerByIDCompletedEventHandler UpdateComputerByIDCompleted { add { updateComputerByIDCompleted += value; } remove { updateComputerByIDCompleted -= value; } }
         
-        public event GetComputerRolesCompletedEventHandler GetComputerRolesCompleted { add { bn += value; } remove { bn -= value; } }
+        public event GetComputerRolesCompletedEventHandler GetComputerRolesCompleted { add { getComputerRolesCompleted += value; } remove { getComputerRolesCompleted -= value; } }
         
-        public event AddLocationCompletedEventHandler AddLocationCompleted { add { bo += value; } remove { bo -= value; } }
+        public event AddLocationCompletedEventHandler AddLocationCompleted { add { addLocationCompleted += value; } remove { addLocationCompleted -= value; } }
         
         public event DeleteLocationCompletedEventHandler DeleteLocationCompleted;
         
