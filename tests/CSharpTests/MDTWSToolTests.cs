@@ -18,7 +18,7 @@ namespace CSharpTests
 
         public MDTWSToolTests(WsStubs stubs)
         {
-            exe = Path.Combine(stubs.Root, "006_MDTWSTool", "src", "bin", "Debug", "MDTWSTool.exe");
+            exe = Path.Combine(stubs.Root, "src", "MDTWSTool", "bin", "Debug", "MDTWSTool.exe");
         }
 
         string Run(params string[] args)

@@ -1,5 +1,5 @@
 -- The MDT database's prestaging procedures that Service1.asmx calls; run after the MDT database's own script
--- (004_TeltaRo/src/Schema/MDT.sql). A configuration is a computer of the MDT database (ComputerIdentity: ID, Description and
+-- (src/TeltaRo/Schema/MDT.sql). A configuration is a computer of the MDT database (ComputerIdentity: ID, Description and
 -- the identifiers it is known by); its computer settings (Settings, Type C) say whether it may install (OSInstall).
 USE MDT
 GO
