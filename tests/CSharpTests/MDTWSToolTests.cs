@@ -1,4 +1,4 @@
-// MDTWSTool (jobs W1-W5): the built exe, as its app.config has it, against the three SOAP stand-ins that
+// MDTWSTool: the built exe, as its app.config has it, against the three SOAP stand-ins that
 // scripts/start.sh wsstubs serves on 127.0.0.1:8085. Each chain of calls reads what the calls before it changed.
 using System.Diagnostics;
 using System.IO;
@@ -56,16 +56,16 @@ namespace CSharpTests
             Assert.Equal("True\n", Run("/AddComputerToCollection=PC002;;PS100010;PS1"));
             Assert.Equal("PC001\nPC002\n", Run("/GetCollectionMembers=PS100010;PS1"));
             // Four parts go to the SCCM service alone: its resource ID, and no failed MDT call after it.
-            Assert.Matches("^[1-9][0-9]*\n$", Run("/AddComputer=PC-W2;;00:11:22:33:44:BB;PS1"));
+            Assert.Matches("^[1-9][0-9]*\n$", Run("/AddComputer=PC-NEW;;00:11:22:33:44:BB;PS1"));
         }
 
         [Fact]
         public void MdtComputerIdentity()
         {
             // Five parts go to the MDT service alone: its ID is the only line.
-            string id = Run("/AddComputer=SN-W4;AT-W4;00:11:22:33:44:AA;UUID-W4;W4 desk").TrimEnd('\n');
+            string id = Run("/AddComputer=SN-1;AT-1;00:11:22:33:44:AA;UUID-1;Desk 1").TrimEnd('\n');
             Assert.Equal(id + "\n", Run("/GetComputerID=;;00-11-22-33-44-aa;"));
-            string identity = "AT-W4;W4 desk;" + id + ";00:11:22:33:44:AA;SN-W4;UUID-W4\n";
+            string identity = "AT-1;Desk 1;" + id + ";00:11:22:33:44:AA;SN-1;UUID-1\n";
             Assert.Equal(identity, Run("/GetComputer=" + id));
             Assert.Contains(identity, Run("/GetComputers"));
         }

@@ -1,4 +1,4 @@
-// PeldaTor (jobs P1-P4) through the started site: scripts/start.sh peldator starts the SQL Server stand-in on 14332 (MDT and
+// PeldaTor through the started site: scripts/start.sh peldator starts the SQL Server stand-in on 14332 (MDT and
 // SCCM databases) and the site on 8082. Each test inserts its own rows with SqlClient, then asks MDT.asmx over SOAP or
 // MDTWCF.svc over HTTP.
 using System;

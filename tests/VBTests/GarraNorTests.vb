@@ -56,7 +56,7 @@ Public Class GarraNorTests
     End Sub
 
     <Fact>
-    Public Sub G1_OverviewListsLocationsWithTheirModesAndSwitches()
+    Public Sub OverviewListsLocationsWithTheirModesAndSwitches()
         Dim north = site.AddLocation("North " & unique, "YES", "192.0.2.11")
         Dim south = site.AddLocation("South " & unique, "NO", "192.0.2.12")
 
@@ -69,7 +69,7 @@ Public Class GarraNorTests
     End Sub
 
     <Fact>
-    Public Sub G2_SwitchLocationModeFlipsMaintenanceInTheDatabase()
+    Public Sub SwitchLocationModeFlipsMaintenanceInTheDatabase()
         Dim id = site.AddLocation("West " & unique, "NO", "192.0.2.21")
         Dim browser As New GarraNorBrowser()
 
@@ -82,7 +82,7 @@ Public Class GarraNorTests
     End Sub
 
     <Fact>
-    Public Sub G3_SwitchGlobalModePutsEveryGatewayInMaintenanceAndBack()
+    Public Sub SwitchGlobalModePutsEveryGatewayInMaintenanceAndBack()
         site.AddLocation("East " & unique, "NO", "192.0.2.31")
         Dim browser As New GarraNorBrowser()
         Assert.Equal("NO", browser.IsInMaintenanceMode("192.0.2.31"))
@@ -100,7 +100,7 @@ Public Class GarraNorTests
     End Sub
 
     <Fact>
-    Public Sub G4_AboutRenders()
+    Public Sub AboutRenders()
         Dim page = New GarraNorBrowser().Get("/Home/About")
 
         Assert.Equal(HttpStatusCode.OK, page.Status)
@@ -108,7 +108,7 @@ Public Class GarraNorTests
     End Sub
 
     <Fact>
-    Public Sub G5_IsInMaintenanceModeAnswersFromTheLocationOfTheGateway()
+    Public Sub IsInMaintenanceModeAnswersFromTheLocationOfTheGateway()
         site.AddLocation("Up " & unique, "YES", "192.0.2.51")
         site.AddLocation("Down " & unique, "NO", "192.0.2.52")
         Dim browser As New GarraNorBrowser()
@@ -124,18 +124,18 @@ Public Class GarraNorTests
     End Function
 
     <Fact>
-    Public Sub G6_G7_RegisterLogOffAndLogOn()
+    Public Sub RegisterLogOffAndLogOn()
         Dim user = "user" & unique
         Dim browser As New GarraNorBrowser()
 
-        ' G7: register, and land signed in; the same name again is refused with AccountValidation's message.
+        ' Register, and land signed in; the same name again is refused with AccountValidation's message.
         browser.Post("/Account/Register", "UserName=" & user & "&Email=" & user & "%40example.org&Password=secret1&ConfirmPassword=secret1")
         Assert.Equal(HttpStatusCode.Found, browser.Status)
         Assert.Equal(user, SignedInAs(browser))
         Assert.Contains("That user name is taken.", New GarraNorBrowser().Post("/Account/Register",
             "UserName=" & user & "&Email=other%40example.org&Password=secret1&ConfirmPassword=secret1").Body)
 
-        ' G6: log off, log on with the right password, a wrong one and no user name.
+        ' Log off, log on with the right password, a wrong one and no user name.
         browser.Get("/Account/LogOff")
         Assert.Equal(HttpStatusCode.Found, browser.Status)
         Assert.Null(SignedInAs(browser))
@@ -153,7 +153,7 @@ Public Class GarraNorTests
     End Sub
 
     <Fact>
-    Public Sub G8_ChangePassword()
+    Public Sub ChangePassword()
         Dim user = "pass" & unique
         Dim browser As New GarraNorBrowser()
 

@@ -21,7 +21,7 @@ Public Class MDTMonitorEventTests
         Me.app = app
     End Sub
 
-    ' M1: the site root is PostEvent; an event with a computer name is forwarded and logged, and the monitoring server's id comes back.
+    ' The site root is PostEvent; an event with a computer name is forwarded and logged, and the monitoring server's id comes back.
     <Fact>
     Public Sub PostEventForwardsLogsAndReturnsTheId()
         Dim browser = New Browser(Url).Get("/?computerName=PC1&uniqueID=&stepName=Install&currentStep=1&totalSteps=5&message=hi&messageId=41000")
@@ -38,7 +38,7 @@ Public Class MDTMonitorEventTests
         Assert.DoesNotContain("abc-1", File.ReadAllText(log))
     End Sub
 
-    ' M2: Index answers with empty content.
+    ' Index answers with empty content.
     <Fact>
     Public Sub IndexIsEmpty()
         Dim browser = New Browser(Url).Get("/MDTMonitorEvent/Index")

@@ -36,7 +36,7 @@ Public Class PreStagedComputersTests
         Return answer.Descendants(name).First().Value
     End Function
 
-    ' S2 and S3: two computers imported into the SCCM site (MACs in 12- and 17-character forms), then associated.
+    ' Two computers imported into the SCCM site (MACs in 12- and 17-character forms), then associated.
     <Fact>
     Public Sub ImportsAndAssociatesComputers()
         Dim source = PreStagedApp.Post("CreateResourceRecord", "MACAddress", "00155d0000a1", "UUID", "4C4C4544003010398030B4C04F4A0001", "ComputerName", "OLDPC")
@@ -55,7 +55,7 @@ Public Class PreStagedComputersTests
                         Value(PreStagedApp.Post("CreateAssociation", "strSourceComputerName", "OLDPC", "strDestinationComputer", "NOSUCHPC"), "ASSRESULT"))
     End Sub
 
-    ' S1 and S6: task-sequence collections from the SCCM views; an imported computer (a member of SMS00001) finds the
+    ' Task-sequence collections from the SCCM views; an imported computer (a member of SMS00001) finds the
     ' task-sequence adverts of its collections by its MAC.
     <Fact>
     Public Sub ListsTaskSequenceCollectionsAndAComputersAdverts()
@@ -76,7 +76,7 @@ Public Class PreStagedComputersTests
         Assert.Equal("1", Value(info, "NUMTSS"))
     End Sub
 
-    ' S5, S7 and S4: a configuration of the MDT database is listed; a MAC is not staged until the configuration gets it.
+    ' A configuration of the MDT database is listed; a MAC is not staged until the configuration gets it.
     <Fact>
     Public Sub PrestagesAConfiguration()
         PreStagedApp.Sql(PreStagedApp.Mdt, "INSERT INTO ComputerIdentity (Description, AssetTag) VALUES (@p0, @p1)", "Reception PC", "A-1001")

@@ -17,7 +17,7 @@ Public Class TeltaRoDatabases
 
 End Class
 
-''' <summary>Jobs T1-T3: TeltaRo's models MDT2010U1Entities and MDT2010_ProdEntities against the SQL Server stand-in.</summary>
+''' <summary>TeltaRo's models MDT2010U1Entities and MDT2010_ProdEntities against the SQL Server stand-in.</summary>
 Public Class TeltaRoTests
     Implements IClassFixture(Of TeltaRoDatabases)
 
@@ -27,7 +27,7 @@ Public Class TeltaRoTests
     Public Sub New(ByVal databases As TeltaRoDatabases)
     End Sub
 
-    ' T1: a computer and its settings inserted through the model come back from the ComputerSettings view by MAC address.
+    ' A computer and its settings inserted through the model come back from the ComputerSettings view by MAC address.
     <Fact>
     Public Sub QueriesComputerSettingsByMacAddress()
         Using mdt As New MDT2010U1Entities(MdtModel)
@@ -46,7 +46,7 @@ Public Class TeltaRoTests
         End Using
     End Sub
 
-    ' T2: RetrievePackages returns the mappings of the programs the SCCM inventory lists for that MAC address only.
+    ' RetrievePackages returns the mappings of the programs the SCCM inventory lists for that MAC address only.
     <Fact>
     Public Sub RetrievePackagesMapsTheInventoriedPrograms()
         Dim sccm = TeltaRoDatabases.Server & "SCCM", mdtDatabase = TeltaRoDatabases.Server & "MDT"
@@ -63,7 +63,7 @@ Public Class TeltaRoTests
         End Using
     End Sub
 
-    ' T3: a location's Maintenance changed through SaveChanges is read back by a new context.
+    ' A location's Maintenance changed through SaveChanges is read back by a new context.
     <Fact>
     Public Sub UpdatesLocationMaintenance()
         Dim id As Integer
