@@ -11,25 +11,25 @@ using Mono.Data.Sqlite;
 
 namespace SqlServer
 {
-    enum K { Word, Var, Name, Str, Num, Sym }
+    enum TokenKind { Word, Var, Name, Str, Num, Sym }
 
     class Tok
     {
-        public K Kind;
+        public TokenKind Kind;
         public string Text;
-        public Tok(K kind, string text) { Kind = kind; Text = text; }
-        public bool Is(string word) { return Kind == K.Word && string.Equals(Text, word, StringComparison.OrdinalIgnoreCase); }
-        public bool IsSym(string s) { return Kind == K.Sym && Text == s; }
-        public bool IsName { get { return Kind == K.Word || Kind == K.Name; } }
+        public Tok(TokenKind kind, string text) { Kind = kind; Text = text; }
+        public bool Is(string word) { return Kind == TokenKind.Word && string.Equals(Text, word, StringComparison.OrdinalIgnoreCase); }
+        public bool IsSym(string s) { return Kind == TokenKind.Sym && Text == s; }
+        public bool IsName { get { return Kind == TokenKind.Word || Kind == TokenKind.Name; } }
         public bool IsDbo { get { return IsName && Text.Equals("dbo", StringComparison.OrdinalIgnoreCase); } }
 
         public override string ToString()
         {
             switch (Kind)
             {
-                case K.Name: return "[" + Text.Replace("]", "]]") + "]";
-                case K.Str: return "'" + Text.Replace("'", "''") + "'";
-                case K.Var: return "@v_" + Text.ToLowerInvariant();
+                case TokenKind.Name: return "[" + Text.Replace("]", "]]") + "]";
+                case TokenKind.Str: return "'" + Text.Replace("'", "''") + "'";
+                case TokenKind.Var: return "@v_" + Text.ToLowerInvariant();
                 default: return Text;
             }
         }
@@ -81,14 +81,14 @@ namespace SqlServer
                         if (s[i] == close) { if (i + 1 < s.Length && s[i + 1] == close) { sb.Append(close); i += 2; continue; } i++; break; }
                         sb.Append(s[i++]);
                     }
-                    toks.Add(new Tok(c == '\'' ? K.Str : K.Name, sb.ToString()));
+                    toks.Add(new Tok(c == '\'' ? TokenKind.Str : TokenKind.Name, sb.ToString()));
                     continue;
                 }
                 if (char.IsDigit(c))
                 {
                     int st = i;
                     while (i < s.Length && (char.IsDigit(s[i]) || s[i] == '.')) i++;
-                    toks.Add(new Tok(K.Num, s.Substring(st, i - st)));
+                    toks.Add(new Tok(TokenKind.Num, s.Substring(st, i - st)));
                     continue;
                 }
                 if (char.IsLetter(c) || c == '_' || c == '@')
@@ -96,12 +96,12 @@ namespace SqlServer
                     int st = i++;
                     while (i < s.Length && (char.IsLetterOrDigit(s[i]) || s[i] == '_' || s[i] == '@')) i++;
                     string w = s.Substring(st, i - st);
-                    toks.Add(c == '@' ? new Tok(K.Var, w.Substring(1)) : new Tok(K.Word, w));
+                    toks.Add(c == '@' ? new Tok(TokenKind.Var, w.Substring(1)) : new Tok(TokenKind.Word, w));
                     continue;
                 }
                 string two = i + 1 < s.Length ? s.Substring(i, 2) : "";
-                if (two == "<=" || two == ">=" || two == "<>" || two == "!=") { toks.Add(new Tok(K.Sym, two)); i += 2; continue; }
-                toks.Add(new Tok(K.Sym, c.ToString()));
+                if (two == "<=" || two == ">=" || two == "<>" || two == "!=") { toks.Add(new Tok(TokenKind.Sym, two)); i += 2; continue; }
+                toks.Add(new Tok(TokenKind.Sym, c.ToString()));
                 i++;
             }
             return toks;
@@ -154,8 +154,8 @@ namespace SqlServer
                     continue;
                 }
                 if (k.Is("insert") && next != null && !next.Is("into")) { o.Add("insert into"); continue; }
-                if (k.Kind == K.Var && k.Text.Equals("@rowcount", StringComparison.OrdinalIgnoreCase)) { vars.Add("__rowcount"); o.Add("@v___rowcount"); continue; }
-                if (k.Kind == K.Var) { vars.Add(k.Text.ToLowerInvariant()); o.Add(k.ToString()); continue; }
+                if (k.Kind == TokenKind.Var && k.Text.Equals("@rowcount", StringComparison.OrdinalIgnoreCase)) { vars.Add("__rowcount"); o.Add("@v___rowcount"); continue; }
+                if (k.Kind == TokenKind.Var) { vars.Add(k.Text.ToLowerInvariant()); o.Add(k.ToString()); continue; }
                 if (k.Is("scope_identity") && next != null && next.IsSym("(") && next2 != null && next2.IsSym(")")) { o.Add("last_insert_rowid()"); i += 2; continue; }
                 o.Add(k.ToString());
             }
@@ -236,10 +236,10 @@ namespace SqlServer
                     }
                     else if (item[1].Text.ToLowerInvariant().Contains("char")) item.InsertRange(typeEnd, Lex("COLLATE NOCASE"));
                 }
-                if (o.Count > open + 1) o.Add(new Tok(K.Sym, ","));
+                if (o.Count > open + 1) o.Add(new Tok(TokenKind.Sym, ","));
                 o.AddRange(item);
             }
-            o.Add(new Tok(K.Sym, ")"));
+            o.Add(new Tok(TokenKind.Sym, ")"));
             return o;
         }
     }
@@ -306,7 +306,7 @@ namespace SqlServer
             var statements = Parse(toks);
             // A batch may start with a procedure name and its arguments, without EXEC.
             if (!TSql.StatementStarts.Contains(statements[0][0].Text) && ProcText(ObjectName(statements[0], 0, out _)) != null)
-                statements[0].Insert(0, new Tok(K.Word, "EXEC"));
+                statements[0].Insert(0, new Tok(TokenKind.Word, "EXEC"));
             if (inProc) procDepth++;
             try { foreach (var s in statements) Execute(s, vars); }
             finally { if (inProc) procDepth--; }
@@ -340,7 +340,7 @@ namespace SqlServer
                     else if (k.IsSym(")")) depth--;
                     else if (k.Is("case")) cases++;
                     else if (k.Is("end") && cases > 0) cases--;
-                    else if (depth == 0 && cases == 0 && (k.IsSym(";") || (k.Kind == K.Word && TSql.StatementStarts.Contains(k.Text)))) break;
+                    else if (depth == 0 && cases == 0 && (k.IsSym(";") || (k.Kind == TokenKind.Word && TSql.StatementStarts.Contains(k.Text)))) break;
                     s.Add(k);
                 }
                 list.Add(s);
