@@ -101,7 +101,7 @@ namespace WebServices
         }
 
         // The object's settings, made on first use; null when there is no such object.
-        static ObjectSettings Of(int id, string type)
+        static ObjectSettings SettingsOf(int id, string type)
         {
             if (!Exists(id, type)) return null;
             ObjectSettings s;
@@ -246,7 +246,7 @@ namespace WebServices
             lock (Sync)
             {
                 ComputerIdentity c = FindComputer(SerialNumber, AssetTag, MacAddress, UUID);
-                return c == null ? new string[0] : Of(c.ID, "C").Roles.ToArray();
+                return c == null ? new string[0] : SettingsOf(c.ID, "C").Roles.ToArray();
             }
         }
 
@@ -513,7 +513,7 @@ namespace WebServices
             lock (Sync)
             {
                 Named r = Find(Roles, Role);
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return r != null && s != null && AddTo(s.Roles, r.Name);
             }
         }
@@ -524,7 +524,7 @@ namespace WebServices
             lock (Sync)
             {
                 Named r = Find(Roles, RoleID);
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return r != null && s != null && AddTo(s.Roles, r.Name);
             }
         }
@@ -534,7 +534,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Roles, null);
             }
         }
@@ -544,7 +544,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Roles, Role ?? "");
             }
         }
@@ -555,7 +555,7 @@ namespace WebServices
             lock (Sync)
             {
                 Named r = Find(Roles, RoleID);
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return r == null ? "" : RemoveFrom(s == null ? null : s.Roles, r.Name);
             }
         }
@@ -672,7 +672,7 @@ namespace WebServices
             lock (Sync)
             {
                 Named p = Find(Packages, Package);
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return p != null && s != null && AddTo(s.Packages, p.Name);
             }
         }
@@ -683,7 +683,7 @@ namespace WebServices
             lock (Sync)
             {
                 Named p = Find(Packages, PackageID);
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return p != null && s != null && AddTo(s.Packages, p.Name);
             }
         }
@@ -693,7 +693,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Packages, null);
             }
         }
@@ -703,7 +703,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Packages, Package ?? "");
             }
         }
@@ -714,7 +714,7 @@ namespace WebServices
             lock (Sync)
             {
                 Named p = Find(Packages, PackageID);
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return p == null ? "" : RemoveFrom(s == null ? null : s.Packages, p.Name);
             }
         }
@@ -766,7 +766,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return s == null ? "" : Read(s.Settings, Setting);
             }
         }
@@ -777,7 +777,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 string name = SettingNames.FirstOrDefault(n => Same(n, Setting));
                 if (s == null || name == null) return "";
                 s.Settings[name] = Value ?? "";
@@ -790,7 +790,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return s == null ? "" : Read(s.Custom, Setting);
             }
         }
@@ -801,7 +801,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 if (s == null || string.IsNullOrEmpty(Setting) || SettingNames.Any(n => Same(n, Setting))) return "";
                 s.Custom[Setting.Trim()] = Value ?? "";
                 return s.Custom[Setting.Trim()];
@@ -814,7 +814,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 if (s == null) return false;
                 foreach (KeyValuePair<string, string> d in DefaultSettings)
                     if (!s.Settings.ContainsKey(d.Key)) s.Settings[d.Key] = d.Value;
@@ -828,7 +828,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 if (s == null) return "";
                 string gone = string.Join("\n", s.Settings.Concat(s.Custom).Select(x => x.Key + "=" + x.Value));
                 s.Settings.Clear();
@@ -844,7 +844,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return s != null && AddTo(s.Applications, Application);
             }
         }
@@ -854,7 +854,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Applications, null);
             }
         }
@@ -864,7 +864,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Applications, Application ?? "");
             }
         }
@@ -874,7 +874,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return s != null && AddTo(s.Administrators, Administrator);
             }
         }
@@ -884,7 +884,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Administrators, null);
             }
         }
@@ -894,7 +894,7 @@ namespace WebServices
         {
             lock (Sync)
             {
-                ObjectSettings s = Of(ID, Type);
+                ObjectSettings s = SettingsOf(ID, Type);
                 return RemoveFrom(s == null ? null : s.Administrators, Administrator ?? "");
             }
         }
