@@ -7,6 +7,7 @@ using System.Collections.Generic;
 using System.Data.Metadata.Edm;
 using System.Data.Objects;
 using System.IO;
+using System.Net;
 using System.Linq;
 using System.Reflection;
 using System.Web;
@@ -32,7 +33,7 @@ namespace System.Data.Services
         {
             DataServiceConfiguration config = Configuration();
             string path = context.Request.Path;
-            int end = path.IndexOf(".svc", StringComparison.OrdinalIgnoreCase) + 4;
+            int end = path.IndexOf(".svc", StringComparison.OrdinalIgnoreCase) + ".svc".Length;
             Uri serviceRoot = new Uri(context.Request.Url, path.Substring(0, end) + "/");
             ODataVersion version = (ODataVersion)Enum.Parse(typeof(ODataVersion), config.DataServiceBehavior.MaxProtocolVersion.ToString());
             ODataMessageWriterSettings settings = new ODataMessageWriterSettings { Version = version, BaseUri = serviceRoot };
@@ -52,12 +53,12 @@ namespace System.Data.Services
                     // Only reads are served: the access rules hold no write right.
                     if (context.Request.HttpMethod != "GET" && context.Request.HttpMethod != "HEAD")
                     {
-                        Error(writer, response, 403, "Forbidden");
+                        Error(writer, response, HttpStatusCode.Forbidden, "Forbidden");
                         return;
                     }
                     if (context.Request.QueryString.AllKeys.Any(k => k != null && k.StartsWith("$")))
                     {
-                        Error(writer, response, 501, "Query options are not supported.");
+                        Error(writer, response, HttpStatusCode.NotImplemented, "Query options are not supported.");
                         return;
                     }
                     if (path.Substring(end).Trim('/').Length == 0)
@@ -76,21 +77,21 @@ namespace System.Data.Services
                     }
                     catch (ODataException e)
                     {
-                        Error(writer, response, e is ODataUnrecognizedPathException ? 404 : 400, e.Message);
+                        Error(writer, response, e is ODataUnrecognizedPathException ? HttpStatusCode.NotFound : HttpStatusCode.BadRequest, e.Message);
                         return;
                     }
                     EntitySetSegment setSegment = odataPath.FirstSegment as EntitySetSegment;
                     KeySegment keySegment = odataPath.Count == 2 ? odataPath.LastSegment as KeySegment : null;
                     if (setSegment == null || odataPath.Count > 2 || (odataPath.Count == 2 && keySegment == null))
                     {
-                        Error(writer, response, 501, "Only the service document, entity sets and entities by key are served.");
+                        Error(writer, response, HttpStatusCode.NotImplemented, "Only the service document, entity sets and entities by key are served.");
                         return;
                     }
                     EntitySet set = sets.Single(s => s.Name == setSegment.EntitySet.Name);
                     EntitySetRights needed = keySegment == null ? EntitySetRights.ReadMultiple : EntitySetRights.ReadSingle;
                     if ((config.RightsOf(set.Name) & needed) == 0)
                     {
-                        Error(writer, response, 403, "Forbidden");
+                        Error(writer, response, HttpStatusCode.Forbidden, "Forbidden");
                         return;
                     }
 
@@ -112,7 +113,7 @@ namespace System.Data.Services
                     object found;
                     if (!source.TryGetObjectByKey(new EntityKey(source.DefaultContainerName + "." + set.Name, keySegment.Keys), out found))
                     {
-                        Error(writer, response, 404, "Resource not found for the segment '" + set.Name + "'.");
+                        Error(writer, response, HttpStatusCode.NotFound, "Resource not found for the segment '" + set.Name + "'.");
                         return;
                     }
                     entryWriter = writer.CreateODataEntryWriter(setSegment.EntitySet, setSegment.EntitySet.ElementType);
@@ -194,9 +195,9 @@ namespace System.Data.Services
             };
         }
 
-        static void Error(ODataMessageWriter writer, ResponseMessage response, int status, string message)
+        static void Error(ODataMessageWriter writer, ResponseMessage response, HttpStatusCode status, string message)
         {
-            response.StatusCode = status;
+            response.StatusCode = (int)status;
             writer.WriteError(new ODataError { Message = message }, false);
         }
 

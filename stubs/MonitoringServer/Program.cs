@@ -38,7 +38,7 @@ class Program
             }
             else
             {
-                response.StatusCode = 404;
+                response.StatusCode = (int)HttpStatusCode.NotFound;
                 body = "not found";
             }
             byte[] bytes = Encoding.UTF8.GetBytes(body);
