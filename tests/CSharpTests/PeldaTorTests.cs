@@ -48,7 +48,7 @@ namespace CSharpTests
             using (var client = new WebClient())
             {
                 client.Headers["Content-Type"] = "text/xml; charset=utf-8";
-                client.Headers["SOAPAction"] = "\"http://services.example/" + method + "\"";
+                client.Headers["SOAPAction"] = "\"" + Ns.NamespaceName + method + "\"";
                 return XDocument.Parse(client.UploadString(Site + "MDT.asmx", envelope.ToString())).Descendants(Ns + method + "Result").Single();
             }
         }
