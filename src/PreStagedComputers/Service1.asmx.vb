@@ -222,13 +222,13 @@ Public Class Service1
         PreStagedDBCmd.Fill(dt)
         Dim dtConfigurations = New DataTable("ITEM")
 
-        Dim objANDRowsColumn As DataColumn = New DataColumn("ConfigID")
-        Dim objORRowsColumn As DataColumn = New DataColumn("ConfigDescription")
-        Dim objUNIONRowsColumn As DataColumn = New DataColumn("ConfigComments")
+        Dim objConfigIDColumn As DataColumn = New DataColumn("ConfigID")
+        Dim objConfigDescriptionColumn As DataColumn = New DataColumn("ConfigDescription")
+        Dim objConfigCommentsColumn As DataColumn = New DataColumn("ConfigComments")
 
-        dtConfigurations.Columns.Add(objANDRowsColumn)
-        dtConfigurations.Columns.Add(objORRowsColumn)
-        dtConfigurations.Columns.Add(objUNIONRowsColumn)
+        dtConfigurations.Columns.Add(objConfigIDColumn)
+        dtConfigurations.Columns.Add(objConfigDescriptionColumn)
+        dtConfigurations.Columns.Add(objConfigCommentsColumn)
 
         Dim r As DataRow = dtConfigurations.NewRow()
         For Each row As DataRow In dt.Rows
