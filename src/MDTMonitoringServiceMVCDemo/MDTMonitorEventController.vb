@@ -44,18 +44,18 @@ Public Class MDTMonitorEventController
 
                 Dim httpClient As New System.Net.WebClient
 
-                Dim imageStream As IO.Stream = httpClient.OpenRead(uri)
+                Dim responseStream As IO.Stream = httpClient.OpenRead(uri)
 
-                Dim reader As New System.IO.StreamReader(imageStream)
+                Dim reader As New System.IO.StreamReader(responseStream)
                 Dim xmlDocument As New Xml.XmlDocument
                 ' The parser will not fetch external DTDs or entities that the reply references.
                 xmlDocument.XmlResolver = Nothing
-                Dim imageAsText As String
-                imageAsText = reader.ReadToEnd()
+                Dim responseText As String
+                responseText = reader.ReadToEnd()
                 reader.Close()
 
                 ' Load the xml string into the XmlDocument
-                xmlDocument.LoadXml(imageAsText)
+                xmlDocument.LoadXml(responseText)
 
                 ' The text of the document's first child node replaces the caller's uniqueID. An
                 ' empty reply is then replaced by a new GUID below.
