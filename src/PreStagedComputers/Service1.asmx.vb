@@ -121,7 +121,10 @@ Public Class Service1
             validUUIDtoCheck = True
         End If
 
-        Dim newResourceID As Integer = AddNewComputer(ComputerName, UUID, MACAddress, Connect())
+        Dim newResourceID As Integer
+        Using connection As WqlConnectionManager = Connect()
+            newResourceID = AddNewComputer(ComputerName, UUID, MACAddress, connection)
+        End Using
 
         If Not validMACtoCheck Then MACAddress = ""
         If Not validUUIDtoCheck Then UUID = ""
@@ -150,15 +153,17 @@ Public Class Service1
     <WebMethod()> _
     Public Function CreateAssociation(ByVal strSourceComputerName As String, ByVal strDestinationComputer As String) As System.Xml.XmlDocument
 
-        Dim strSourceComputerResourceID As String = GetResourceID(Connect(), strSourceComputerName)
-        Dim strDestinationComputerResourceID As String = GetResourceID(Connect(), strDestinationComputer)
         Dim strAssResults As String = "UNEXPECTED ERROR"
-        Dim strValuesUsed = "strSourceComputerResourceID=" & strSourceComputerResourceID & " AND strDestinationComputerResourceID=" & strDestinationComputerResourceID
-        Try
-            strAssResults = AssociateComputer(strSourceComputerResourceID, strDestinationComputerResourceID, Connect())
-        Catch ex As Exception
-            strAssResults = ex.Message() & " Values Used (" & strValuesUsed & ")"
-        End Try
+        Using connection As WqlConnectionManager = Connect()
+            Dim strSourceComputerResourceID As String = GetResourceID(connection, strSourceComputerName)
+            Dim strDestinationComputerResourceID As String = GetResourceID(connection, strDestinationComputer)
+            Dim strValuesUsed = "strSourceComputerResourceID=" & strSourceComputerResourceID & " AND strDestinationComputerResourceID=" & strDestinationComputerResourceID
+            Try
+                strAssResults = AssociateComputer(strSourceComputerResourceID, strDestinationComputerResourceID, connection)
+            Catch ex As Exception
+                strAssResults = ex.Message() & " Values Used (" & strValuesUsed & ")"
+            End Try
+        End Using
 
 
         Dim dtResults = New DataTable("ASSRESULT")
@@ -368,10 +373,10 @@ Public Class Service1
                 Dim index = 0
                 For Each row As DataRow In dt.Rows
                     If index = 0 Then
-                        AdvertisementNames = row("ADVERTISEMENTNAME")
-                        TaskSequenceNames = row("TSNAME")
-                        TaskSequenceDescriptions = row("TSDESCRIPTION")
-                        TaskSequenceCategories = row("TSCATEGORY")
+                        AdvertisementNames = row("ADVERTISEMENTNAME").ToString()
+                        TaskSequenceNames = row("TSNAME").ToString()
+                        TaskSequenceDescriptions = row("TSDESCRIPTION").ToString()
+                        TaskSequenceCategories = row("TSCATEGORY").ToString()
                     Else
                         AdvertisementNames = AdvertisementNames & "|" & row("ADVERTISEMENTNAME")
                         TaskSequenceNames = TaskSequenceNames & "|" & row("TSNAME")
@@ -529,10 +534,10 @@ Public Class Service1
 
         Catch ex As Microsoft.ConfigurationManagement.ManagementProvider.SmsException
             Console.WriteLine("Failed to Connect. Error: " & ex.Message())
-            Return Nothing
+            Throw
         Catch ex As UnauthorizedAccessException
             Console.WriteLine("Failed to authenticate. Error:" & ex.Message)
-            Return Nothing
+            Throw
         End Try
     End Function
 
@@ -572,7 +577,7 @@ Public Class Service1
 
 
         Catch ex As SmsException
-
+            Throw
         End Try
         Return strMatchingResourceID
     End Function

@@ -32,7 +32,7 @@ namespace Microsoft.ConfigurationManagement.ManagementProvider
 
 namespace Microsoft.ConfigurationManagement.ManagementProvider.WqlQueryEngine
 {
-    public class WqlConnectionManager
+    public class WqlConnectionManager : IDisposable
     {
         readonly WqlQueryProcessor queryProcessor = new WqlQueryProcessor();
 
@@ -92,6 +92,10 @@ namespace Microsoft.ConfigurationManagement.ManagementProvider.WqlQueryEngine
         public IResultObject CreateEmbeddedObjectInstance(string propertyPath)
         {
             return new WqlResultObject(propertyPath, new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase));
+        }
+
+        public void Dispose()
+        {
         }
     }
 

@@ -74,6 +74,12 @@ Public Class PreStagedComputersTests
         Assert.Equal("Windows 7 to all", Value(info, "ADVERTISEMENTNAME"))
         Assert.Equal("Windows 7", Value(info, "TSNAME"))
         Assert.Equal("1", Value(info, "NUMTSS"))
+
+        ' A task sequence with no description or category.
+        PreStagedApp.Sql(PreStagedApp.Sccm, "UPDATE v_TaskSequencePackage SET Description = NULL, Category = NULL WHERE PackageID = @p0", "PS100001")
+        info = PreStagedApp.Post("GetComputerInformation", "MACAddress", "00:15:5D:00:00:B1", "UUID", "")
+        Assert.Equal("Windows 7", Value(info, "TSNAME"))
+        Assert.Equal("", Value(info, "TSDESCRIPTION"))
     End Sub
 
     ' A configuration of the MDT database is listed; a MAC is not staged until the configuration gets it.
