@@ -35,7 +35,7 @@ Public Class AccountController
         If ModelState.IsValid Then
             If MembershipService.ValidateUser(model.UserName, model.Password) Then
                 FormsService.SignIn(model.UserName, model.RememberMe)
-                If Not String.IsNullOrEmpty(returnUrl) Then
+                If Not String.IsNullOrEmpty(returnUrl) AndAlso returnUrl.StartsWith("/", StringComparison.Ordinal) AndAlso Not returnUrl.StartsWith("//", StringComparison.Ordinal) AndAlso Not returnUrl.StartsWith("/\", StringComparison.Ordinal) Then
                     Return Redirect(returnUrl)
                 Else
                     Return RedirectToAction("Index", "Home")
