@@ -52,4 +52,11 @@ Public Class HomeController
     Function About() As ActionResult
         Return View()
     End Function
+
+    Protected Overrides Sub Dispose(disposing As Boolean)
+        If disposing Then
+            Context.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
 End Class
