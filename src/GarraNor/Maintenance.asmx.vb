@@ -26,18 +26,19 @@ Public Class Maintenance
             Return GlobalMode
         Else
             If LocationIdentifier <> "" Then
-                Dim Context As New MDT2010_ProdEntities
-                Dim Maintenance As String
-                Maintenance = String.Empty
-                Result = Context.LocationIdentity_DefaultGateway.Where(Function(l) l.DefaultGateway = LocationIdentifier).Select(Function(l) l.LocationIdentity).FirstOrDefault
-                If Result IsNot Nothing Then
-                    Maintenance = Result.Maintenance
-                End If
-                If Maintenance = "YES" Then
-                    Return "YES"
-                Else
-                    Return "NO"
-                End If
+                Using Context As New MDT2010_ProdEntities
+                    Dim Maintenance As String
+                    Maintenance = String.Empty
+                    Result = Context.LocationIdentity_DefaultGateway.Where(Function(l) l.DefaultGateway = LocationIdentifier).Select(Function(l) l.LocationIdentity).FirstOrDefault
+                    If Result IsNot Nothing Then
+                        Maintenance = Result.Maintenance
+                    End If
+                    If Maintenance = "YES" Then
+                        Return "YES"
+                    Else
+                        Return "NO"
+                    End If
+                End Using
             Else
                 Return "NO"
             End If
