@@ -21,9 +21,10 @@ namespace PeldaTor
         [WebMethod]
         public List<RoleIdentity> GetRoles()
         {
-            var e = new MDT2010U1Entities();
-
-            return e.RoleIdentities.ToList();
+            using (var e = new MDT2010U1Entities())
+            {
+                return e.RoleIdentities.ToList();
+            }
         }
 
         /// <summary>
@@ -32,9 +33,10 @@ namespace PeldaTor
         [WebMethod]
         public List<ComputerRole> GetComputerRoles(string MacAddress)
         {
-            var e = new MDT2010U1Entities();
-
-            return e.ComputerRoles.Where(c => c.MacAddress == MacAddress).ToList();
+            using (var e = new MDT2010U1Entities())
+            {
+                return e.ComputerRoles.Where(c => c.MacAddress == MacAddress).ToList();
+            }
         }
 
         /// <summary>
@@ -43,8 +45,10 @@ namespace PeldaTor
         [WebMethod]
         public List<PackageMapping> RetrievePackages(string MacAddress)
         {
-            var e = new MDT2010U1Entities();
-            return e.RetrievePackages(MacAddress).ToList();
+            using (var e = new MDT2010U1Entities())
+            {
+                return e.RetrievePackages(MacAddress).ToList();
+            }
         }
     }
 }
