@@ -121,13 +121,14 @@ Public Class Service1
             validUUIDtoCheck = True
         End If
 
+        If Not validMACtoCheck Then MACAddress = ""
+        If Not validUUIDtoCheck Then UUID = ""
+
         Dim newResourceID As Integer
         Using connection As WqlConnectionManager = Connect()
             newResourceID = AddNewComputer(ComputerName, UUID, MACAddress, connection)
         End Using
 
-        If Not validMACtoCheck Then MACAddress = ""
-        If Not validUUIDtoCheck Then UUID = ""
         newRow = dtResults.NewRow()
         If String.IsNullOrEmpty(MACAddress) And String.IsNullOrEmpty(UUID) Then
             newRow("MAC") = "MAC EMPTY"
