@@ -25,8 +25,8 @@ Public Class MDTMonitorEventController
                 params += "&messageID=" + HttpUtility.UrlEncode(messageId)
                 params += "&severity=" + HttpUtility.UrlEncode(severity)
                 params += "&stepName=" + HttpUtility.UrlEncode(stepName)
-                params += "&currentStep=" + HttpUtility.UrlEncode(CStr(CInt(currentStep)))
-                params += "&totalSteps=" + HttpUtility.UrlEncode(CStr(CInt(totalSteps)))
+                params += "&currentStep=" + HttpUtility.UrlEncode(currentStep.ToString())
+                params += "&totalSteps=" + HttpUtility.UrlEncode(totalSteps.ToString())
                 params += "&id=" + HttpUtility.UrlEncode(id)
                 params += "&message=" + HttpUtility.UrlEncode(message)
                 params += "&dartIP=" + HttpUtility.UrlEncode(dartIP)
@@ -57,10 +57,10 @@ Public Class MDTMonitorEventController
                 ' Load the xml string into the XmlDocument
                 xmlDocument.LoadXml(responseText)
 
-                ' The text of the document's first child node replaces the caller's uniqueID. An
+                ' The text of the document's root element replaces the caller's uniqueID. An
                 ' empty reply is then replaced by a new GUID below.
                 If xmlDocument.ChildNodes.Count > 0 Then
-                    uniqueID = xmlDocument.ChildNodes.Item(0).InnerText
+                    uniqueID = xmlDocument.DocumentElement.InnerText
                 End If
 
             Catch ex As Exception

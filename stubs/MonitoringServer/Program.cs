@@ -1,6 +1,6 @@
 // Stand-in for the deployment monitoring server that MDTMonitoringServiceMVCDemo forwards events to (its MDTMonitoringURL).
 // GET /MDTMonitorEvent/PostEvent?uniqueID=...&computerName=...&... records the event in memory under the computer's id and
-// answers that id as one XML element: a known uniqueID keeps its id, an empty or unknown one gets a new id.
+// answers that id as an XML document of one element: a known uniqueID keeps its id, an empty or unknown one gets a new id.
 using System;
 using System.Collections.Generic;
 using System.Collections.Specialized;
@@ -34,7 +34,7 @@ class Program
                 events[id].Add(new NameValueCollection(request.QueryString));
                 Console.WriteLine("event {0} for {1}: {2}", events[id].Count, id, request.Url.Query);
                 response.ContentType = "text/xml";
-                body = "<ID>" + id + "</ID>";
+                body = "<?xml version=\"1.0\" encoding=\"utf-8\"?><ID>" + id + "</ID>";
             }
             else
             {

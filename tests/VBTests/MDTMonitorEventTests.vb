@@ -32,6 +32,10 @@ Public Class MDTMonitorEventTests
         Dim log = Path.Combine(app.Root, "run", "mvcdemo", "site", "logs", "MDTMonitoringService.log")
         Assert.Contains("PC1 - Install (1/5) - hi (41000) - " & id, File.ReadAllText(log))
 
+        ' An event without step numbers is forwarded too.
+        id = XDocument.Parse(browser.Get("/?computerName=PC2&uniqueID=&stepName=Install&message=hi&messageId=41000").Body).Root.Value
+        Assert.Contains("for " & id & ":", File.ReadAllText(Path.Combine(app.Root, "run", "mvcdemo", "monitoring.log")))
+
         ' Without a computer name nothing is forwarded or logged: the given id is echoed.
         browser.Get("/MDTMonitorEvent/PostEvent?uniqueID=abc-1&stepName=Install")
         Assert.Equal("abc-1", XDocument.Parse(browser.Body).Root.Value)
