@@ -57,8 +57,9 @@ Public Class PreStagedComputersTests
         ' A MAC and UUID of the wrong length are stored blank, as the answer says.
         Dim bad = PreStagedApp.Post("CreateResourceRecord", "MACAddress", "00155D", "UUID", "1234", "ComputerName", "BADPC")
         Assert.Equal("MAC EMPTY", Value(bad, "MAC"))
-        Assert.Equal("", PreStagedApp.Sql(PreStagedApp.Sccm, "SELECT MACAddresses FROM v_R_System WHERE ResourceID = @p0", CInt(Value(bad, "ResourceID"))))
-        Assert.Equal("", PreStagedApp.Sql(PreStagedApp.Sccm, "SELECT SMBIOSGUID FROM v_R_System WHERE ResourceID = @p0", CInt(Value(bad, "ResourceID"))))
+        Dim badID = CInt(Value(bad, "ResourceID"))
+        Assert.Equal("", PreStagedApp.Sql(PreStagedApp.Sccm, "SELECT MACAddresses FROM v_R_System WHERE ResourceID = @p0", badID))
+        Assert.Equal("", PreStagedApp.Sql(PreStagedApp.Sccm, "SELECT SMBIOSGUID FROM v_R_System WHERE ResourceID = @p0", badID))
     End Sub
 
     ' Task-sequence collections from the SCCM views; an imported computer (a member of SMS00001) finds the
